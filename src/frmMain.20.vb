@@ -33,16 +33,23 @@ Partial Public Class frmMain
 
     'Form Objects'
     '------------------------------------------------------------------------------------------------------------------------'
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Panels sit beside the tree, level with its top.
+        ucPoint = New Point(treeMenu.Right + 6, treeMenu.Top)
+        AddAllPanels()
+        SetLineIDValuesVanilla()
+        SetLineIDValuesWarband()
+    End Sub
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         About.Show(Me)
     End Sub
-    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
         About.Show(Me)
     End Sub
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         treeMenu.SelectedNode = treeMenu.Nodes(0)
     End Sub
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         MsgBox("Sorry! The help menu is still a work in progress!", MsgBoxStyle.Exclamation)
     End Sub
 
@@ -50,11 +57,11 @@ Partial Public Class frmMain
     ''' The edition flag is set before LoadModule runs, so anything that reads it while loading sees
     ''' this edition. The Boolean result is not used here.
     ''' </summary>
-    Private Sub btnLoadModule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadModule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadModuleVanilla.Click
         warbandModule = False
         Dim success As Boolean = panSettings.LoadModule()
     End Sub
-    Private Sub btnLoadModuleWarband_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnLoadModuleWarband_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadModuleWarband.Click
         warbandModule = True
         Dim success As Boolean = panSettings.LoadModule()
     End Sub
@@ -139,6 +146,26 @@ Partial Public Class frmMain
             RemoveDecimals += oldVal.Substring(counter, 1)
             counter += 1
         End While
+    End Function
+    ''' <summary>
+    ''' Skips numLines lines and returns the line after them (Nothing at the end of the file).
+    ''' </summary>
+    Public Function SkipLines(ByVal reader As System.IO.StreamReader, ByVal numLines As Integer) As String
+        For i As Integer = 1 To numLines
+            reader.ReadLine()
+        Next
+        Return reader.ReadLine()
+    End Function
+    ''' <summary>
+    ''' Writes line, copies the next numLines lines unchanged, and returns the line after them
+    ''' unwritten (Nothing at the end of the file).
+    ''' </summary>
+    Public Function SkipLinesWrite(ByVal reader As System.IO.StreamReader, ByVal writer As System.IO.StreamWriter, ByVal line As String, ByVal numLines As Integer) As String
+        writer.WriteLine(line)
+        For i As Integer = 1 To numLines
+            writer.WriteLine(reader.ReadLine())
+        Next
+        Return reader.ReadLine()
     End Function
     '------------------------------------------------------------------------------------------------------------------------'
 

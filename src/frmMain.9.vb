@@ -524,6 +524,373 @@ Partial Public Class frmMain
         objReader.Close()
     End Sub
 
+    ''' <summary>
+    ''' Reads conversation.txt with the same dialogue ids and field positions as
+    ''' CreateCONVERSATION. A value whose entry is missing, too short or not a number leaves its
+    ''' input disabled.
+    ''' </summary>
+    Public Sub GetCONVERSATIONValues()
+        Dim fileRead As StreamReader = File.OpenText(modulePath & "\conversation.txt")
+        Dim line As String
+
+        ' Positions the writer takes from Tweaks; the same in both module types.
+        Tweaks.ProsperityVillage.CompleteDeliverGrainField = 38
+        Tweaks.ProsperityVillage.CompleteDeliverCattleField = 44
+        Tweaks.HonorQuests.MakePeaceField = 20
+        Tweaks.HonorQuests.CauseProvocationField = 35
+        Tweaks.HonorQuests.IncriminateRejectField = 16
+        Tweaks.HonorQuests.IncriminateSuccessField = 44
+        Tweaks.HonorQuests.IncriminateRefuseSacrifice1Field = 30
+        Tweaks.HonorQuests.HuntDownFugitiveField = 25
+        Tweaks.HonorOther.AllowPrisonerLordFreeField = 16
+        Tweaks.HonorOther.AllowDefeatedLordFreeField = 16
+        Tweaks.RightToRule.CompanionReturnsSpreadWordField = 12
+        Tweaks.RightToRule.CompanionReturnsWithLetterField = 12
+        Tweaks.RightToRule.RecruitLordField = 12
+        Tweaks.HonorOther.AbandonCauseOfPretenderField = 12
+        Tweaks.HonorQuests.IntrigueAcceptBlameField = 12
+        Tweaks.HonorQuests.IntrigueDeflectBlameField = 12
+        Tweaks.HonorOther.ConfirmRansomDemandField = 12
+        Tweaks.HonorQuests.DuelFailedField = 12
+        Tweaks.HonorQuests.DuelSuccessRewardField = 12
+        Tweaks.HonorQuests.DuelSuccessNoRewardField = 12
+        Tweaks.HonorQuests.IncriminateRefuseSacrifice2Field = 12
+        Tweaks.Misc.MercenaryContractLengthInitialField = 12
+
+        line = fileRead.ReadLine
+        While Not line Is Nothing
+            line = fileRead.ReadLine
+            If InStr(line, "dlga_village_elder_request_mission_ask:village_elder_pretalk.1 ") > 0 Then
+                ReadFieldValue(line, 9, panQuestsVillage.chkEldersRepeat, Tweaks.QuestRepeatTimersVillage.EldersRepeat)
+            ElseIf InStr(line, "dlga_arena_master_fight_result:arena_master_pre_talk.1 ") > 0 Then
+                ReadFieldValue(line, 12, panArena.numMeleeToDefeat1, Tweaks.ArenaMeleeRewards.Round1ToDefeat)
+            ElseIf InStr(line, "dlga_arena_master_fight_result:arena_master_pre_talk.2 ") > 0 Then
+                ReadFieldValue(line, 28, panArena.numMeleeReward1, Tweaks.ArenaMeleeRewards.Round1Reward)
+                ReadFieldValue(line, 12, panArena.numMeleeToDefeat2, Tweaks.ArenaMeleeRewards.Round2ToDefeat)
+            ElseIf InStr(line, "dlga_arena_master_fight_result:arena_master_pre_talk.3 ") > 0 Then
+                ReadFieldValue(line, 12, panArena.numMeleeToDefeat3, Tweaks.ArenaMeleeRewards.Round3ToDefeat)
+                ReadFieldValue(line, 32, panArena.numMeleeReward2, Tweaks.ArenaMeleeRewards.Round2Reward)
+            ElseIf InStr(line, "dlga_arena_master_fight_result:arena_master_pre_talk.4 ") > 0 Then
+                ReadFieldValue(line, 12, panArena.numMeleeToDefeat4, Tweaks.ArenaMeleeRewards.Round4ToDefeat)
+                ReadFieldValue(line, 28, panArena.numMeleeReward3, Tweaks.ArenaMeleeRewards.Round3Reward)
+            ElseIf InStr(line, "dlga_arena_master_fight_result:arena_master_pre_talk.5 ") > 0 Then
+                ReadFieldValue(line, 24, panArena.numMeleeReward4, Tweaks.ArenaMeleeRewards.Round4Reward)
+            ElseIf InStr(line, "dlga_arena_master_fight_result:arena_master_pre_talk.6 ") > 0 Then
+                ReadFieldValue(line, 16, panArena.numMeleeReward5, Tweaks.ArenaMeleeRewards.Round5Reward)
+            ElseIf InStr(line, "dlga_arena_training_melee_intro_reward:arena_training_melee_intro_2 ") > 0 Then
+                ReadFieldValue(line, 12, panArena.numMeleeReward1, Tweaks.ArenaMeleeRewards.Round1Reward)
+                ReadFieldValue(line, 8, panArena.numMeleeToDefeat1, Tweaks.ArenaMeleeRewards.Round1ToDefeat)
+                ReadFieldValue(line, 20, panArena.numMeleeReward2, Tweaks.ArenaMeleeRewards.Round2Reward)
+                ReadFieldValue(line, 16, panArena.numMeleeToDefeat2, Tweaks.ArenaMeleeRewards.Round2ToDefeat)
+                ReadFieldValue(line, 28, panArena.numMeleeReward3, Tweaks.ArenaMeleeRewards.Round3Reward)
+                ReadFieldValue(line, 24, panArena.numMeleeToDefeat3, Tweaks.ArenaMeleeRewards.Round3ToDefeat)
+                ReadFieldValue(line, 36, panArena.numMeleeReward4, Tweaks.ArenaMeleeRewards.Round4Reward)
+                ReadFieldValue(line, 32, panArena.numMeleeToDefeat4, Tweaks.ArenaMeleeRewards.Round4ToDefeat)
+                ReadFieldValue(line, 40, panArena.numMeleeReward5, Tweaks.ArenaMeleeRewards.Round5Reward)
+            ElseIf InStr(line, "dlga_arena_training_melee_explain_reward:arena_master_melee_pretalk ") > 0 Then
+                ReadFieldValue(line, 12, panArena.numMeleeReward1, Tweaks.ArenaMeleeRewards.Round1Reward)
+                ReadFieldValue(line, 8, panArena.numMeleeToDefeat1, Tweaks.ArenaMeleeRewards.Round1ToDefeat)
+                ReadFieldValue(line, 20, panArena.numMeleeReward2, Tweaks.ArenaMeleeRewards.Round2Reward)
+                ReadFieldValue(line, 16, panArena.numMeleeToDefeat2, Tweaks.ArenaMeleeRewards.Round2ToDefeat)
+                ReadFieldValue(line, 28, panArena.numMeleeReward3, Tweaks.ArenaMeleeRewards.Round3Reward)
+                ReadFieldValue(line, 24, panArena.numMeleeToDefeat3, Tweaks.ArenaMeleeRewards.Round3ToDefeat)
+                ReadFieldValue(line, 36, panArena.numMeleeReward4, Tweaks.ArenaMeleeRewards.Round4Reward)
+                ReadFieldValue(line, 32, panArena.numMeleeToDefeat4, Tweaks.ArenaMeleeRewards.Round4ToDefeat)
+                ReadFieldValue(line, 40, panArena.numMeleeReward5, Tweaks.ArenaMeleeRewards.Round5Reward)
+            ElseIf InStr(line, "dlga_tavernkeeper_talk:ransom_broker_sell_prisoners ") > 0 Then
+                ' The entry the save inserts is already there, so the save does not add it again.
+                Tweaks.Prisoners.TavernKeepersBuyPrisoners = True
+            ElseIf InStr(line, "dlga_companion_quitting_response:companion_quitting_no ") > 0 Then
+                ReadFieldValue(line, 8, panPartySize.chkPreventCompanionsLeaving, Tweaks.PartySize.PreventCompanionsFromLeaving)
+            ElseIf InStr(line, "dlga_village_elder_deliver_grain_mission_accept:close_window ") > 0 Then
+                ReadFieldValue(line, 16, panReputationVillage.numDeliverGrainAccept, Tweaks.ReputationVillage.DeliverGrainAccept)
+            ElseIf InStr(line, "dlga_village_elder_deliver_grain_thank:village_elder_deliver_grain_thank_2 ") > 0 Then
+                ReadFieldValue(line, 34, panReputationVillage.numDeliverGrainSuccess, Tweaks.ReputationVillage.DeliverGrainSuccess)
+                ReadFieldValue(line, Tweaks.ProsperityVillage.CompleteDeliverGrainField, panProsperityVillage.numCompleteDeliverGrain, Tweaks.ProsperityVillage.CompleteDeliverGrain)
+            ElseIf InStr(line, "dlga_village_elder_deliver_cattle_mission_accept:close_window ") > 0 Then
+                ReadFieldValue(line, 16, panReputationVillage.numDeliverCattleAccept, Tweaks.ReputationVillage.DeliverCattleAccept)
+            ElseIf InStr(line, "dlga_start:village_elder_deliver_cattle_thank ") > 0 Then
+                ReadFieldValue(line, 40, panReputationVillage.numDeliverCattleSuccess, Tweaks.ReputationVillage.DeliverCattleSuccess)
+                ReadFieldValue(line, Tweaks.ProsperityVillage.CompleteDeliverCattleField, panProsperityVillage.numCompleteDeliverCattle, Tweaks.ProsperityVillage.CompleteDeliverCattle)
+            ElseIf InStr(line, "dlga_village_elder_train_peasants_against_bandits_mission_accept:close_window ") > 0 Then
+                ReadFieldValue(line, 16, panReputationVillage.numTrainPeasantsAccept, Tweaks.ReputationVillage.TrainPeasantsAccept)
+            ElseIf InStr(line, "dlga_tavernkeeper_deliver_wine:tavernkeeper_pretalk ") > 0 Then
+                ReadFieldValue(line, 75, panReputationTown.numDeliverWineSuccess, Tweaks.ReputationTown.DeliverWineSuccess)
+            ElseIf InStr(line, "dlga_mayor_begin:lord_deal_with_night_bandits_completed ") > 0 Then
+                ReadFieldValue(line, 31, panReputationTown.numNightBanditsSuccess, Tweaks.ReputationTown.NightBanditsSuccess)
+            ElseIf InStr(line, "dlga_mayor_looters_quest_destroyed_2:close_window ") > 0 Then
+                ReadFieldValue(line, 42, panReputationTown.numLootersSuccess, Tweaks.ReputationTown.LootersSuccess)
+            ElseIf InStr(line, "dlga_mayor_begin:mayor_friendly_pretalk ") > 0 Then
+                ReadFieldValue(line, 44, panReputationTown.numTroublesomeBanditsSuccess, Tweaks.ReputationTown.TroublesomeBanditsSuccess)
+            ElseIf InStr(line, "dlga_mayor_begin:close_window ") > 0 Then
+                ReadFieldValue(line, 46, panReputationTown.numMoveCattleSuccess, Tweaks.ReputationTown.MoveCattleSuccess)
+            ElseIf InStr(line, "dlga_mayor_begin:close_window.1 ") > 0 Then
+                ReadFieldValue(line, 59, panReputationTown.numKidnappedGirlSuccess, Tweaks.ReputationTown.KidnappedGirlSuccess)
+            ElseIf InStr(line, "dlga_start:close_window.36 ") > 0 Then
+                ReadFieldValue(line, 77, panReputationTown.numEscortCaravanSuccess, Tweaks.ReputationTown.EscortCaravanSuccess)
+            ElseIf InStr(line, "dlga_tavernkeeper_buy_drinks_end:tavernkeeper_pretalk ") > 0 Then
+                ReadFieldValue(line, 16, panReputationTown.numBuyDrinks, Tweaks.ReputationTown.BuyDrinks)
+            ElseIf InStr(line, "dlga_lord_persuade_lords_to_make_peace_pay:close_window ") > 0 Then
+                ReadFieldValue(line, 22, panReputationTown.numBringPeaceAcceptMoney, Tweaks.ReputationTown.BringPeaceAcceptMoney)
+            ElseIf InStr(line, "dlga_lord_persuade_lords_to_make_peace_no_pay:close_window ") > 0 Then
+                ReadFieldValue(line, 16, panReputationTown.numBringPeaceDeclineMoney, Tweaks.ReputationTown.BringPeaceDeclineMoney)
+                ReadFieldValue(line, Tweaks.HonorQuests.MakePeaceField, panHonorQuests.numMakePeace, Tweaks.HonorQuests.MakePeace)
+            ElseIf InStr(line, "dlga_start:lady_escort_lady_succeeded ") > 0 Then
+                ReadFieldValue(line, 46, panReputationLady.numEscortLadySuccess, Tweaks.ReputationLady.EscortLadySuccess)
+            ElseIf InStr(line, "dlga_start:lady_generic_mission_succeeded ") > 0 Then
+                ReadFieldValue(line, 42, panReputationLady.numRescueLordSuccess, Tweaks.ReputationLady.RescueLordSuccess)
+            ElseIf InStr(line, "dlga_start:rescue_prisoner_succeed_1 ") > 0 Or InStr(line, "dlga_start:rescue_prisoner_succeed_2 ") > 0 Then
+                ReadFieldValue(line, 38, panReputationLady.numRescueLordSuccess, Tweaks.ReputationLady.RescueLordSuccess)
+            ElseIf InStr(line, "dlga_lady_quest_duel_for_lady_3_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 28, panReputationLady.numDuelAccept, Tweaks.ReputationLady.DuelAccept)
+            ElseIf InStr(line, "dlga_lady_quest_duel_for_lady_3_rejected:close_window ") > 0 Then
+                ReadFieldValue(line, 17, panReputationLady.numDuelReject, Tweaks.ReputationLady.DuelReject)
+            ElseIf InStr(line, "dlga_lady_qst_duel_for_lady_succeeded_2:lady_pretalk ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLady.numDuelSuccess, Tweaks.ReputationLady.DuelSuccess)
+            ElseIf InStr(line, "dlga_lady_qst_duel_for_lady_failed_2:lady_pretalk ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLady.numDuelFailed, Tweaks.ReputationLady.DuelFailed)
+            ElseIf InStr(line, "dlga_lord_start:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 31, panReputationLord1.numRaidCaravanSuccess, Tweaks.ReputationLord.RaidCaravanSuccess)
+                ReadFieldValue(line, Tweaks.HonorQuests.CauseProvocationField, panHonorQuests.numCauseProvocation, Tweaks.HonorQuests.CauseProvocation)
+            ElseIf InStr(line, "dlga_quest_meet_spy_in_enemy_town_accepted:quest_meet_spy_in_enemy_town_accepted_response ") > 0 Then
+                ReadFieldValue(line, 73, panReputationLord1.numMeetSpyAccept, Tweaks.ReputationLord.MeetSpyAccept)
+            ElseIf InStr(line, "dlga_quest_meet_spy_in_enemy_town_completed_2:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord1.numMeetSpySuccess, Tweaks.ReputationLord.MeetSpySuccess)
+            ElseIf InStr(line, "dlga_lord_tell_mission_incriminate_commander_fin:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 32, panReputationLord1.numIncriminateCommanderAccept, Tweaks.ReputationLord.IncriminateCommanderAccept)
+            ElseIf InStr(line, "dlga_lord_tell_mission_incriminate_commander_rejected:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord1.numIncriminateCommanderReject, Tweaks.ReputationLord.IncriminateCommanderReject)
+                ReadFieldValue(line, Tweaks.HonorQuests.IncriminateRejectField, panHonorQuests.numIncriminateReject, Tweaks.HonorQuests.IncriminateReject)
+            ElseIf InStr(line, "dlga_lord_start:lord_generic_mission_completed.1 ") > 0 Then
+                ReadFieldValue(line, 40, panReputationLord1.numIncriminateCommanderSuccess, Tweaks.ReputationLord.IncriminateCommanderSuccess)
+                ReadFieldValue(line, Tweaks.HonorQuests.IncriminateSuccessField, panHonorQuests.numIncriminateSuccess, Tweaks.HonorQuests.IncriminateSuccess)
+            ElseIf InStr(line, "dlga_lord_start:close_window ") > 0 Then
+                ReadFieldValue(line, 26, panReputationLord1.numIncriminateCommanderFailed, Tweaks.ReputationLord.IncriminateCommanderFailed)
+                ReadFieldValue(line, Tweaks.HonorQuests.IncriminateRefuseSacrifice1Field, panHonorQuests.numIncriminateRefuseSacrifice1, Tweaks.HonorQuests.IncriminateRefuseSacrifice1)
+            ElseIf InStr(line, "dlga_lord_mission_deal_with_bandits_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 18, panReputationLord1.numDealWithBanditsAccept, Tweaks.ReputationLord.DealWithBanditsAccept)
+            ElseIf InStr(line, "dlga_lord_start:lord_deal_with_bandits_completed ") > 0 Then
+                ReadFieldValue(line, 22, panReputationLord1.numDealWithBanditsSuccess, Tweaks.ReputationLord.DealWithBanditsSuccess)
+            ElseIf InStr(line, "dlga_lord_start:lord_pretalk.1 ") > 0 Then
+                ReadFieldValue(line, 22, panReputationLord1.numDealWithBanditsFailed, Tweaks.ReputationLord.DealWithBanditsFailed)
+            ElseIf InStr(line, "dlga_lord_tell_mission_follow_spy_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 32, panReputationLord1.numFollowSpyAccept, Tweaks.ReputationLord.FollowSpyAccept)
+            ElseIf InStr(line, "dlga_lord_start:lord_follow_spy_completed ") > 0 Then
+                ReadFieldValue(line, 56, panReputationLord1.numFollowSpyCaptureBoth, Tweaks.ReputationLord.FollowSpyCaptureBoth)
+            ElseIf InStr(line, "dlga_lord_start:lord_follow_spy_half_completed ") > 0 Then
+                ReadFieldValue(line, 51, panReputationLord1.numFollowSpyCaptureSpy, Tweaks.ReputationLord.FollowSpyCaptureSpy)
+            ElseIf InStr(line, "dlga_lord_start:lord_follow_spy_half_completed.1 ") > 0 Then
+                ReadFieldValue(line, 51, panReputationLord1.numFollowSpyCaptureFacilitator, Tweaks.ReputationLord.FollowSpyCaptureFacilitator)
+            ElseIf InStr(line, "dlga_lord_start:lord_follow_spy_failed ") > 0 Then
+                ReadFieldValue(line, 41, panReputationLord1.numFollowSpyCaptureNeither, Tweaks.ReputationLord.FollowSpyCaptureNeither)
+            ElseIf InStr(line, "dlga_lord_start:lord_generic_mission_completed.2 ") > 0 Then
+                ReadFieldValue(line, 22, panReputationLord1.numSerfsSuccess, Tweaks.ReputationLord.SerfsSuccess)
+            ElseIf InStr(line, "dlga_lord_bring_back_runaway_serfs_failed_1a:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord1.numSerfsFailed, Tweaks.ReputationLord.SerfsFailed)
+            ElseIf InStr(line, "dlga_lord_bring_back_runaway_serfs_failed_1b:close_window ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord1.numSerfsLetGo, Tweaks.ReputationLord.SerfsLetGo)
+            ElseIf InStr(line, "dlga_lord_tell_mission_collect_debt_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 17, panReputationLord2.numCollectDebtAccept, Tweaks.ReputationLord.CollectDebtAccept)
+            ElseIf InStr(line, "dlga_lord_collect_debt_pay:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 16, panReputationLord2.numCollectDebtSuccess, Tweaks.ReputationLord.CollectDebtSuccess)
+            ElseIf InStr(line, "dlga_lord_start:close_window.1 ") > 0 Then
+                ReadFieldValue(line, 32, panReputationLord2.numKillMerchantSuccess, Tweaks.ReputationLord.KillMerchantSuccess)
+            ElseIf InStr(line, "dlga_lord_kill_local_merchant_let_go_2:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 17, panReputationLord2.numKillMerchantLetGo, Tweaks.ReputationLord.KillMerchantLetGo)
+            ElseIf InStr(line, "dlga_lord_mission_deliver_message_rejected_rudely_3:close_window ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord2.numDeliverMessageReject, Tweaks.ReputationLord.DeliverMessageReject)
+            ElseIf InStr(line, "dlga_lord_message_delivered:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 30, panReputationLord2.numDeliverMessageFriendSuccess, Tweaks.ReputationLord.DeliverMessageFriendSuccess)
+            ElseIf InStr(line, "dlga_lord_message_delivered_enemy:close_window ") > 0 Then
+                ReadFieldValue(line, 26, panReputationLord2.numDeliverMessageEnemySuccess, Tweaks.ReputationLord.DeliverMessageEnemySuccess)
+            ElseIf InStr(line, "dlga_lord_mission_hunt_down_fugitive_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 17, panReputationLord2.numKillFugitiveAccept, Tweaks.ReputationLord.KillFugitiveAccept)
+            ElseIf InStr(line, "dlga_lord_hunt_down_fugitive_reward_accept:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 22, panReputationLord2.numKillFugitiveSuccessReward, Tweaks.ReputationLord.KillFugitiveSuccessReward)
+            ElseIf InStr(line, "dlga_lord_hunt_down_fugitive_reward_reject:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 21, panReputationLord2.numKillFugitiveSuccessNoReward, Tweaks.ReputationLord.KillFugitiveSuccessNoReward)
+                ReadFieldValue(line, Tweaks.HonorQuests.HuntDownFugitiveField, panHonorQuests.numHuntDownFugitive, Tweaks.HonorQuests.HuntDownFugitive)
+            ElseIf InStr(line, "dlga_lord_hunt_down_fugitive_fail:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 17, panReputationLord2.numKillFugitiveFailed, Tweaks.ReputationLord.KillFugitiveFailed)
+            ElseIf InStr(line, "dlga_lord_ask_pardon_after_renounce_peace:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 49, panReputationLord2.numAskForPardonAccept, Tweaks.ReputationLord.AskForPardonAccept)
+            ElseIf InStr(line, "dlga_lord_ask_pardon_terms_rejected:close_window ") > 0 Then
+                ReadFieldValue(line, 16, panReputationLord2.numAskForPardonReject, Tweaks.ReputationLord.AskForPardonReject)
+            ElseIf InStr(line, "dlga_lord_tell_mission_capture_enemy_hero_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 37, panReputationLord2.numCaptureLordAccept, Tweaks.ReputationLord.CaptureLordAccept)
+            ElseIf InStr(line, "dlga_capture_enemy_hero_thank:capture_enemy_hero_thank_2 ") > 0 Then
+                ReadFieldValue(line, 69, panReputationLord2.numCaptureLordSuccess, Tweaks.ReputationLord.CaptureLordSuccess)
+            ElseIf InStr(line, "dlga_lord_mission_raise_troops_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 37, panReputationLord2.numTrainTroopsAccept, Tweaks.ReputationLord.TrainTroopsAccept)
+            ElseIf InStr(line, "dlga_lord_active_mission_2:lord_raise_troops_thank ") > 0 Then
+                ReadFieldValue(line, 61, panReputationLord2.numTrainTroopsSuccess, Tweaks.ReputationLord.TrainTroopsSuccess)
+            ElseIf InStr(line, "dlga_lord_mission_collect_taxes_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 17, panReputationLord2.numCollectTaxesAccept, Tweaks.ReputationLord.CollectTaxesAccept)
+            ElseIf InStr(line, "dlga_lord_collect_taxes_success:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 44, panReputationLord2.numCollectTaxesSuccess, Tweaks.ReputationLord.CollectTaxesSuccess)
+            ElseIf InStr(line, "dlga_lord_collect_taxes_fail:lord_pretalk ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord2.numCollectTaxesFailed, Tweaks.ReputationLord.CollectTaxesFailed)
+            ElseIf InStr(line, "dlga_lord_give_conclude_2:close_window ") > 0 Then
+                ReadFieldValue(line, 22, panReputationLord3.numJoinClaimant, Tweaks.ReputationLord.JoinClaimant)
+            ElseIf InStr(line, "dlga_lord_lend_companion_end:lord_pretalk.1 ") > 0 Then
+                ReadFieldValue(line, 22, panReputationLord3.numLendCompanion, Tweaks.ReputationLord.LendCompanion)
+            ElseIf InStr(line, "dlga_lord_report_to_army_completed:close_window ") > 0 Then
+                ReadFieldValue(line, 21, panReputationLord3.numReportForCampaign, Tweaks.ReputationLord.ReportForCampaign)
+            ElseIf InStr(line, "dlga_lord_mission_told_deliver_cattle_to_army_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 41, panReputationLord3.numBringCattleAccept, Tweaks.ReputationLord.BringCattleAccept)
+            ElseIf InStr(line, "dlga_lord_start:lord_deliver_cattle_to_army_thank ") > 0 Then
+                ReadFieldValue(line, 27, panReputationLord3.numBringCattleSuccess, Tweaks.ReputationLord.BringCattleSuccess)
+            ElseIf InStr(line, "dlga_lord_mission_told_scout_waypoints_accepted:close_window ") > 0 Then
+                ReadFieldValue(line, 44, panReputationLord3.numScoutAccept, Tweaks.ReputationLord.ScoutAccept)
+            ElseIf InStr(line, "dlga_lord_start:lord_scout_waypoints_thank ") > 0 Then
+                ReadFieldValue(line, 34, panReputationLord3.numScoutSuccess, Tweaks.ReputationLord.ScoutSuccess)
+            ElseIf InStr(line, "dlga_party_encounter_offer_dont_fight:close_window ") > 0 Then
+                ReadFieldValue(line, 16, panReputationLord3.numBattleAvoid, Tweaks.ReputationLord.BattleAvoid)
+            ElseIf InStr(line, "dlga_party_encounter_lord_hostile_ultimatum_surrender:close_window ") > 0 Then
+                ReadFieldValue(line, 28, panReputationLord3.numBattleSurrenderOrDie, Tweaks.ReputationLord.BattleSurrenderOrDie)
+            ElseIf InStr(line, "dlga_lord_attack_verify_cancel:close_window ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord3.numBattleCallOffAttack, Tweaks.ReputationLord.BattleCallOffAttack)
+            ElseIf InStr(line, "dlga_lord_attack_verify_commit:close_window ") > 0 Then
+                ReadFieldValue(line, 63, panReputationLord3.numBattleAttackFriend, Tweaks.ReputationLord.BattleAttackFriend)
+            ElseIf InStr(line, "dlga_freed_lord_answer:freed_lord_answer_2 ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord3.numRescueLordFree, Tweaks.ReputationLord.RescueLordFree)
+                ReadFieldValue(line, Tweaks.HonorOther.AllowPrisonerLordFreeField, panHonorOther.numAllowPrisonerLordFree, Tweaks.HonorOther.AllowPrisonerLordFree)
+            ElseIf InStr(line, "dlga_freed_lord_answer:freed_lord_answer_1 ") > 0 Then
+                ReadFieldValue(line, 26, panReputationLord3.numRescueLordPrisoner, Tweaks.ReputationLord.RescueLordPrisoner)
+            ElseIf InStr(line, "dlga_defeat_lord_answer:defeat_lord_answer_1 ") > 0 Then
+                ReadFieldValue(line, 22, panReputationLord3.numCaptureLordPrisoner, Tweaks.ReputationLord.CaptureLordPrisoner)
+            ElseIf InStr(line, "dlga_defeat_lord_answer:defeat_lord_answer_2 ") > 0 Then
+                ReadFieldValue(line, 12, panReputationLord3.numCaptureLordFree, Tweaks.ReputationLord.CaptureLordFree)
+                ReadFieldValue(line, Tweaks.HonorOther.AllowDefeatedLordFreeField, panHonorOther.numAllowDefeatedLordFree, Tweaks.HonorOther.AllowDefeatedLordFree)
+            ElseIf InStr(line, "dlga_event_triggered:companion_rejoin_response.1 ") > 0 Then
+                ReadFieldValue(line, Tweaks.RightToRule.CompanionReturnsSpreadWordField, panRightToRule.numCompanionReturnsSpreadWord, Tweaks.RightToRule.CompanionReturnsSpreadWord)
+            ElseIf InStr(line, "dlga_companion_embassy_results:companion_rejoin_response ") > 0 Then
+                ReadFieldValue(line, Tweaks.RightToRule.CompanionReturnsWithLetterField, panRightToRule.numCompanionReturnsWithLetter, Tweaks.RightToRule.CompanionReturnsWithLetter)
+            ElseIf InStr(line, "dlga_lord_recruit_7_decision:lord_recruit_pledge ") > 0 Then
+                ReadFieldValue(line, Tweaks.RightToRule.RecruitLordField, panRightToRule.numRecruitLord, Tweaks.RightToRule.RecruitLord)
+            ElseIf InStr(line, "dlga_pretender_quit_rebel:close_window ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorOther.AbandonCauseOfPretenderField, panHonorOther.numAbandonCauseOfPretender, Tweaks.HonorOther.AbandonCauseOfPretender)
+            ElseIf InStr(line, "dlga_intrigue_quest_state_complaint_failed:intrigue_quest_state_accept_blame ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorQuests.IntrigueAcceptBlameField, panHonorQuests.numIntrigueAcceptBlame, Tweaks.HonorQuests.IntrigueAcceptBlame)
+            ElseIf InStr(line, "dlga_intrigue_quest_state_complaint_failed:intrigue_quest_state_deflect_blame ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorQuests.IntrigueDeflectBlameField, panHonorQuests.numIntrigueDeflectBlame, Tweaks.HonorQuests.IntrigueDeflectBlame)
+            ElseIf InStr(line, "dlga_lady_captive_confirm:close_window.1 ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorOther.ConfirmRansomDemandField, panHonorOther.numConfirmRansomDemand, Tweaks.HonorOther.ConfirmRansomDemand)
+            ElseIf InStr(line, "dlga_lady_duel_lost_flaunt_conventions:close_window ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorQuests.DuelFailedField, panHonorQuests.numDuelFailed, Tweaks.HonorQuests.DuelFailed)
+            ElseIf InStr(line, "dlga_lady_qst_duel_for_lady_succeeded_1:lady_qst_duel_for_lady_succeeded_2.1 ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorQuests.DuelSuccessRewardField, panHonorQuests.numDuelSuccessReward, Tweaks.HonorQuests.DuelSuccessReward)
+            ElseIf InStr(line, "dlga_lady_qst_duel_for_lady_succeeded_1:lady_qst_duel_for_lady_succeeded_2.2 ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorQuests.DuelSuccessNoRewardField, panHonorQuests.numDuelSuccessNoReward, Tweaks.HonorQuests.DuelSuccessNoReward)
+            ElseIf InStr(line, "dlga_sacrificed_messenger_cancel_2:sacrificed_messenger_cancel_3 ") > 0 Then
+                ReadFieldValue(line, Tweaks.HonorQuests.IncriminateRefuseSacrifice2Field, panHonorQuests.numIncriminateRefuseSacrifice2, Tweaks.HonorQuests.IncriminateRefuseSacrifice2)
+            ElseIf InStr(line, "dlga_lord_mercenary_service_verify_2:lord_mercenary_service_accept_3 ") > 0 Then
+                ReadFieldValue(line, Tweaks.Misc.MercenaryContractLengthInitialField, panMisc.numMercenaryContractLengthInitial, Tweaks.Misc.MercenaryContractLengthInitial)
+            End If
+        End While
+
+        fileRead.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Enables input and reads field position of line into tweakValue when the line holds that
+    ''' field and it is a number; otherwise leaves both as they are.
+    ''' </summary>
+    Private Sub ReadFieldValue(ByVal line As String, ByVal position As Integer, ByVal input As Control, ByRef tweakValue As String)
+        If Convert.ToInt32(DefineFields(line, 9999)) >= position AndAlso IsNumeric(DefineFields(line, position)) Then
+            input.Enabled = True
+            tweakValue = DefineFields(line, position)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads the reinforcement thresholds and waves from mission_templates.txt, passing the same
+    ''' lines after each template's header as CreateMISSION_TEMPLATES does. A value whose line is
+    ''' too short or not a number leaves its input disabled.
+    ''' </summary>
+    Public Sub GetMISSION_TEMPLATESValues()
+        Dim reader As StreamReader = File.OpenText(modulePath & "\mission_templates.txt")
+        Dim strFileLine As String
+
+        ' Each reinforcement line holds its waves at field 8 and its troop threshold at field 12,
+        ' in both module types.
+        Tweaks.Reinforcements.SiegeBelfryThresholdDefendersField = 12
+        Tweaks.Reinforcements.SiegeBelfryWavesDefendersField = 8
+        Tweaks.Reinforcements.SiegeBelfryThresholdAttackersField = 12
+        Tweaks.Reinforcements.SiegeBelfryWavesAttackersField = 8
+        Tweaks.Reinforcements.SiegeThresholdDefendersField = 12
+        Tweaks.Reinforcements.SiegeWavesDefendersField = 8
+        Tweaks.Reinforcements.SiegeThresholdAttackersField = 12
+        Tweaks.Reinforcements.SiegeWavesAttackersField = 8
+        Tweaks.Reinforcements.StandardBattleThresholdDefendersField = 12
+        Tweaks.Reinforcements.StandardBattleWavesDefendersField = 8
+        Tweaks.Reinforcements.StandardBattleThresholdAttackersField = 12
+        Tweaks.Reinforcements.StandardBattleWavesAttackersField = 8
+        Tweaks.Reinforcements.VillageRaidThresholdDefendersField = 12
+        Tweaks.Reinforcements.VillageRaidWavesDefendersField = 8
+        Tweaks.Reinforcements.VillageRaidThresholdAttackersField = 12
+        Tweaks.Reinforcements.VillageRaidWavesAttackersField = 8
+
+        strFileLine = reader.ReadLine
+        Do Until strFileLine Is Nothing
+            strFileLine = reader.ReadLine
+
+            If InStr(strFileLine, "mst_castle_attack_walls_belfry ") > 0 Then
+                If Not warbandModule Then
+                    strFileLine = SkipLines(reader, 25)
+                Else
+                    strFileLine = SkipLines(reader, 27)
+                End If
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeBelfryThresholdDefendersField, panReinforcements.numSiegeBelfryThresholdDefenders, Tweaks.Reinforcements.SiegeBelfryThresholdDefenders)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeBelfryWavesDefendersField, panReinforcements.numSiegeBelfryWavesDefenders, Tweaks.Reinforcements.SiegeBelfryWavesDefenders)
+                strFileLine = SkipLines(reader, 1)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeBelfryThresholdAttackersField, panReinforcements.numSiegeBelfryThresholdAttackers, Tweaks.Reinforcements.SiegeBelfryThresholdAttackers)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeBelfryWavesAttackersField, panReinforcements.numSiegeBelfryWavesAttackers, Tweaks.Reinforcements.SiegeBelfryWavesAttackers)
+            ElseIf InStr(strFileLine, "mst_castle_attack_walls_ladder ") > 0 Then
+                If Not warbandModule Then
+                    strFileLine = SkipLines(reader, 23)
+                Else
+                    strFileLine = SkipLines(reader, 24)
+                End If
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeThresholdDefendersField, panReinforcements.numSiegeThresholdDefenders, Tweaks.Reinforcements.SiegeThresholdDefenders)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeWavesDefendersField, panReinforcements.numSiegeWavesDefenders, Tweaks.Reinforcements.SiegeWavesDefenders)
+                strFileLine = SkipLines(reader, 1)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeThresholdAttackersField, panReinforcements.numSiegeThresholdAttackers, Tweaks.Reinforcements.SiegeThresholdAttackers)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.SiegeWavesAttackersField, panReinforcements.numSiegeWavesAttackers, Tweaks.Reinforcements.SiegeWavesAttackers)
+            ElseIf InStr(strFileLine, "mst_lead_charge ") > 0 Then
+                If Not warbandModule Then
+                    strFileLine = SkipLines(reader, 14)
+                    ' The defenders' threshold shares the waves line in a non-Warband module.
+                    ReadFieldValue(strFileLine, Tweaks.Reinforcements.StandardBattleThresholdDefendersField, panReinforcements.numStandardBattleThresholdDefenders, Tweaks.Reinforcements.StandardBattleThresholdDefenders)
+                Else
+                    strFileLine = SkipLines(reader, 13)
+                End If
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.StandardBattleWavesDefendersField, panReinforcements.numStandardBattleWavesDefenders, Tweaks.Reinforcements.StandardBattleWavesDefenders)
+                If warbandModule Then
+                    ' In a Warband module the defenders' threshold is two lines further on.
+                    strFileLine = SkipLines(reader, 2)
+                    ReadFieldValue(strFileLine, Tweaks.Reinforcements.StandardBattleThresholdDefendersField, panReinforcements.numStandardBattleThresholdDefenders, Tweaks.Reinforcements.StandardBattleThresholdDefenders)
+                End If
+                strFileLine = SkipLines(reader, 0)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.StandardBattleThresholdAttackersField, panReinforcements.numStandardBattleThresholdAttackers, Tweaks.Reinforcements.StandardBattleThresholdAttackers)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.StandardBattleWavesAttackersField, panReinforcements.numStandardBattleWavesAttackers, Tweaks.Reinforcements.StandardBattleWavesAttackers)
+            ElseIf InStr(strFileLine, "mst_village_raid ") > 0 Then
+                If Not warbandModule Then
+                    strFileLine = SkipLines(reader, 12)
+                Else
+                    strFileLine = SkipLines(reader, 13)
+                End If
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.VillageRaidThresholdDefendersField, panReinforcements.numVillageRaidThresholdDefenders, Tweaks.Reinforcements.VillageRaidThresholdDefenders)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.VillageRaidWavesDefendersField, panReinforcements.numVillageRaidWavesDefenders, Tweaks.Reinforcements.VillageRaidWavesDefenders)
+                strFileLine = SkipLines(reader, 0)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.VillageRaidThresholdAttackersField, panReinforcements.numVillageRaidThresholdAttackers, Tweaks.Reinforcements.VillageRaidThresholdAttackers)
+                ReadFieldValue(strFileLine, Tweaks.Reinforcements.VillageRaidWavesAttackersField, panReinforcements.numVillageRaidWavesAttackers, Tweaks.Reinforcements.VillageRaidWavesAttackers)
+            End If
+        Loop
+
+        reader.Close()
+    End Sub
+
 #End Region
 
 End Class

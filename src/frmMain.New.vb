@@ -14,7 +14,7 @@ Partial Public Class frmMain
 		Loop Until ret + 0.01 > 1 - valueToFind / 100 And ret - 0.01 < 1 - valueToFind / 100
 	End Sub
 
-	Private Sub btnSaveChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+	Private Sub btnSaveChanges_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveChanges.Click
 		If moduleLoaded Then
 			If MsgBox("Are you sure you want to save these changes?" & vbCrLf & vbCrLf & "Backups of your current files will automatically be saved in the ""TweakMB backups"" subfolder of the current module.", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
 				SaveAllFiles()

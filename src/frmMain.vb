@@ -91,7 +91,7 @@ Partial Public Class frmMain
     Public okToChangePlayerFactionColor As Boolean = True
 
     'tweak object for holding all tweak values
-    Dim Tweaks As New Tweak
+    Friend Tweaks As New Tweak
     ''' <summary>
     ''' Two separate LineIDs instances are kept, one for vanilla modules and one for Warband
     ''' modules.

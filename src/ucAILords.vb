@@ -1,0 +1,3 @@
+Public Class ucAILords
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucAmmo
+
+End Class

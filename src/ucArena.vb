@@ -1,0 +1,3 @@
+Public Class ucArena
+
+End Class

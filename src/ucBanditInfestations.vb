@@ -1,0 +1,3 @@
+Public Class ucBanditInfestations
+
+End Class

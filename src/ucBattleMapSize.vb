@@ -1,0 +1,3 @@
+Public Class ucBattleMapSize
+
+End Class

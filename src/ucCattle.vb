@@ -1,0 +1,3 @@
+Public Class ucCattle
+
+End Class

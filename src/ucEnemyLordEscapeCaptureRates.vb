@@ -1,0 +1,3 @@
+Public Class ucEnemyLordEscapeCaptureRates
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucFiefIncome
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucFoodConsumption
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucGettingStarted
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucHonorQuests
+
+End Class

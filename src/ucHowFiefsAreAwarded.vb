@@ -1,0 +1,3 @@
+Public Class ucHowFiefsAreAwarded
+
+End Class

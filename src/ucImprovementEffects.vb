@@ -1,0 +1,3 @@
+Public Class ucImprovementEffects
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucLog
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucMerchants
+
+End Class

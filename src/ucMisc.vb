@@ -1,0 +1,3 @@
+Public Class ucMisc
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucPartySize
+
+End Class

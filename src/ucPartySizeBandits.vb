@@ -1,0 +1,3 @@
+Public Class ucPartySizeBandits
+
+End Class

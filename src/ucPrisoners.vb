@@ -1,0 +1,3 @@
+Public Class ucPrisoners
+
+End Class

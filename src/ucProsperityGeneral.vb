@@ -1,0 +1,3 @@
+Public Class ucProsperityGeneral
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucProsperityVillage
+
+End Class

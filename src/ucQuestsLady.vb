@@ -1,0 +1,3 @@
+Public Class ucQuestsLady
+
+End Class

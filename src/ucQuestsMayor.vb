@@ -1,0 +1,3 @@
+Public Class ucQuestsMayor
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucQuestsVillage
+
+End Class

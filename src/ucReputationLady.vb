@@ -1,0 +1,3 @@
+Public Class ucReputationLady
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucReputationLord2
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucReputationLord3
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucReputationTown
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucReputationVillage
+
+End Class

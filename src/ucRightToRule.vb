@@ -1,0 +1,3 @@
+Public Class ucRightToRule
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucSieges
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucTaxInefficiency
+
+End Class

@@ -1,0 +1,3 @@
+Public Class ucTournamentFrequency
+
+End Class

@@ -1,0 +1,48 @@
+Public Module TestHelpers
+
+    ''' <summary>
+    ''' The program's main form as My.Application creates it, shown so its Load handler has run.
+    ''' </summary>
+    Public Function ShownMainForm() As frmMain
+        Dim form As frmMain = Global.MB_test.My.MyProject.Forms.frmMain
+        If Not form.Visible Then form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Public Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "mbtest-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' Runs action, closing each message box it shows, and returns the texts they showed.
+    ''' </summary>
+    Public Function ClosingMessageBoxes(ByVal action As Action) As List(Of String)
+        Dim texts As New List(Of String)
+        Dim closer As New Timer With {.Interval = 100}
+        AddHandler closer.Tick, Sub()
+                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                        If f.GetType().Name.Contains("MessageBox") Then
+                                            texts.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text & " " & MessageText(f))
+                                            f.Close()
+                                        End If
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            action()
+        Finally
+            closer.Stop()
+            closer.Dispose()
+        End Try
+        Return texts
+    End Function
+
+    Private Function MessageText(ByVal f As Form) As String
+        Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        If field Is Nothing Then Return ""
+        Return CStr(field.GetValue(f))
+    End Function
+End Module
