@@ -1143,7 +1143,7 @@ Partial Public Class frmMain
         End Try
 
         Try
-            panReputationLord2.numCollectTaxesAccept.Value = CDec(Tweaks.ReputationLord.CollectDebtAccept)
+            panReputationLord2.numCollectTaxesAccept.Value = CDec(Tweaks.ReputationLord.CollectTaxesAccept)
         Catch
             panReputationLord2.numCollectTaxesAccept.Enabled = False
         End Try

@@ -136,13 +136,13 @@ Partial Public Class frmMain
         End If
     End Sub
     ''' <summary>
-    ''' This keeps characters up to the first numeric one, for example "abc12x" gives "abc". Empty
+    ''' This keeps the whole number before the decimals, for example "24.000000" gives "24". Empty
     ''' input gives "".
     ''' </summary>
     Public Function RemoveDecimals(ByVal oldVal As String) As String
         Dim counter As Integer = 0
         RemoveDecimals = ""
-        While counter < Len(oldVal) AndAlso Not IsNumeric(oldVal.Substring(counter, 1))
+        While counter < Len(oldVal) AndAlso oldVal.Substring(counter, 1) <> "."
             RemoveDecimals += oldVal.Substring(counter, 1)
             counter += 1
         End While

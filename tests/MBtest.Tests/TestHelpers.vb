@@ -46,3 +46,33 @@ Public Module TestHelpers
         Return CStr(field.GetValue(f))
     End Function
 End Module
+
+Public Module ModuleFolders
+
+    ''' <summary>
+    ''' A fresh copy of the test module (Vanilla or Warband) that a test may change.
+    ''' </summary>
+    Public Function CopyOfModule(ByVal kind As String) As String
+        Dim folder As String = Path.Combine(NewFolder(), kind)
+        Directory.CreateDirectory(folder)
+        For Each f As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Module", kind))
+            File.Copy(f, Path.Combine(folder, Path.GetFileName(f)))
+        Next
+        Return folder
+    End Function
+
+    ''' <summary>
+    ''' Loads the folder as the Load Module buttons do once it is chosen.
+    ''' </summary>
+    Public Function LoadedForm(ByVal folder As String, ByVal warband As Boolean) As frmMain
+        Dim form As frmMain = ShownMainForm()
+        form.warbandModule = warband
+        Assert.True(form.panSettings.LoadModuleFolder(folder))
+        Return form
+    End Function
+
+    <System.Runtime.CompilerServices.Extension>
+    Public Function Panel(Of T As Control)(ByVal form As frmMain) As T
+        Return form.Controls.OfType(Of T)().Single()
+    End Function
+End Module
