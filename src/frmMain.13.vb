@@ -295,7 +295,7 @@ Partial Public Class frmMain
                 If panPartySizeBandits.numTundraBanditsParties.Enabled Then
                     If Not warbandModule Then
                     Else
-                        strLine = UpdateFields(strLine, 193, Format(panPartySizeBandits.numSteppeBanditsParties.Value, "0")) 'Uses numSteppeBanditsParties!
+                        strLine = UpdateFields(strLine, 193, Format(panPartySizeBandits.numTundraBanditsParties.Value, "0"))
                     End If
                 End If
 

@@ -3,7 +3,7 @@ Imports System.IO
 Public Class ucSettings
 
     'folder of the running program; the Extra Files folder sits beside it
-    Public appPath As String = Path.GetDirectoryName(GetType(ucSettings).Assembly.Location)
+    Public appPath As String = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)
 
     ''' <summary>
     ''' Asks for the module's folder and loads it. Cancel returns False and changes nothing.

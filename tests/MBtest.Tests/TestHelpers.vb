@@ -17,9 +17,10 @@ Public Module TestHelpers
     End Function
 
     ''' <summary>
-    ''' Runs action, closing each message box it shows, and returns the texts they showed.
+    ''' Runs action, closing each message box it shows (and accepting each other dialog when
+    ''' acceptDialogs is set), and returns the texts the message boxes showed.
     ''' </summary>
-    Public Function ClosingMessageBoxes(ByVal action As Action) As List(Of String)
+    Public Function ClosingMessageBoxes(ByVal action As Action, Optional ByVal acceptDialogs As Boolean = False) As List(Of String)
         Dim texts As New List(Of String)
         Dim closer As New Timer With {.Interval = 100}
         AddHandler closer.Tick, Sub()
@@ -27,6 +28,8 @@ Public Module TestHelpers
                                         If f.GetType().Name.Contains("MessageBox") Then
                                             texts.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text & " " & MessageText(f))
                                             f.Close()
+                                        ElseIf acceptDialogs AndAlso f.Modal Then
+                                            f.DialogResult = DialogResult.OK
                                         End If
                                     Next
                                 End Sub
