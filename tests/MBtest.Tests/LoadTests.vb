@@ -51,3 +51,22 @@ Public Class LoadTests
         Assert.Contains(messages, Function(m) m.Contains("skills.txt"))
     End Sub
 End Class
+
+Public Class PanelFormulaTests
+
+    ''' <summary>
+    ''' The save writes back what these panel methods give, so a load then a save with no edit
+    ''' must give back the stored numbers, fractions in the shown value included.
+    ''' </summary>
+    <Fact>
+    Public Sub ShownPercentagesTurnBackIntoTheStoredNumbers()
+        Dim form As frmMain = LoadedForm(CopyOfModule("Vanilla"), False)
+        form.Tweaks.TroopWages.BaseWageDivider = "3"
+        form.Tweaks.VillageImprovementBuildTimes.EngiNumToSubtractFrom = "30"
+        form.Tweaks.VillageImprovementBuildTimes.EngiNumDivider = "30"
+        form.DisplayInitialValuesTEST()
+
+        Assert.Equal("3", Format(form.Panel(Of ucTroopWages)().CalcBaseWageModifier(), "0"))
+        Assert.Equal("30", Format(form.Panel(Of ucVillageImprovements)().CalculateNumberToSubtractFrom(), "0"))
+    End Sub
+End Class
