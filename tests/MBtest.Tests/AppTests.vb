@@ -24,6 +24,16 @@ Public Class AppTests
     End Sub
 
     <Fact>
+    Public Sub AboutLinkOpensAbout()
+        Dim form As frmMain = TestHelpers.ShownMainForm()
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.LinkLabel3, {New LinkLabelLinkClickedEventArgs(form.LinkLabel3.Links(0))})
+        Dim about As About = Application.OpenForms.OfType(Of About)().Single()
+        Assert.StartsWith("Version ", about.lblVersion.Text)
+        about.btnOK.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of About)())
+    End Sub
+
+    <Fact>
     Public Sub TextFromFilePrintsEachLineOrSaysItIsMissing()
         Dim folder As String = TestHelpers.NewFolder()
         Dim oldDir As String = Directory.GetCurrentDirectory()
