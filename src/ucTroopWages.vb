@@ -13,7 +13,8 @@ Public Class ucTroopWages
     End Function
 
     Private Function DescribeWages() As String
-        Dim baseWage As Decimal = 100 * numBaseWageModifier.Value / 100
+        ' A troop normally paid 100 is paid the base percentage itself.
+        Dim baseWage As Decimal = numBaseWageModifier.Value
         Return "A troop normally paid 100 is paid " & Format(baseWage, "0") & _
             "; mounted " & Format(baseWage * numMountedModifier.Value / 100, "0") & _
             "; mercenary " & Format(baseWage * numMercenaryModifier.Value / 100, "0") & _
