@@ -453,7 +453,7 @@ Partial Public Class frmMain
 
             ' Every line reaches this one write, whether unchanged, replaced or an inserted entry
             ' set above.
-            fileWrite.WriteLine(line)
+            If Not line Is Nothing Then fileWrite.WriteLine(line)
         End While
 
         fileRead.Close()

@@ -57,9 +57,8 @@ Partial Public Class frmMain
                 If panPartySizeBandits.numDesertBanditsMax.Enabled Then fRead = Me.UpdateFields(fRead, 9, Format(panPartySizeBandits.numDesertBanditsMax.Value, "0"))
             End If
 
-            ' On the last pass this writes the Nothing line, which adds an empty line before the
-            ' loop ends.
-            sw.WriteLine(fRead)
+            ' On the last pass fRead is Nothing and nothing is written.
+            If Not fRead Is Nothing Then sw.WriteLine(fRead)
 
         End While
         sr.Close()

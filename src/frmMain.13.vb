@@ -646,7 +646,7 @@ Partial Public Class frmMain
 
             ' The line is written whether or not a branch matched. Lines without a key are copied
             ' exactly as read.
-            objWriter.WriteLine(strLine)
+            If Not strLine Is Nothing Then objWriter.WriteLine(strLine)
         Loop
 
         ' Closing the writer flushes its buffer. Without the close, the end of scriptsTEMP.txt

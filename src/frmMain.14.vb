@@ -30,7 +30,7 @@ Partial Public Class frmMain
 
 
             ' At end of file ReadLine returns Nothing. InStr gives 0 for it, so no branch matches,
-            ' and WriteLine then writes an empty last line before the loop ends.
+            ' and nothing is written before the loop ends.
             Line = stRead.ReadLine
 
             ' The branches form one ElseIf chain. A line that holds more than one marker is edited
@@ -128,7 +128,7 @@ Partial Public Class frmMain
             End If
 
 
-            stWrite.WriteLine(Line)
+            If Not Line Is Nothing Then stWrite.WriteLine(Line)
         Loop
 
         stRead.Close()
@@ -194,7 +194,7 @@ Partial Public Class frmMain
                     End If
                 End If
             End If
-            stWrite.WriteLine(Line)
+            If Not Line Is Nothing Then stWrite.WriteLine(Line)
         Loop
         stRead.Close()
         stWrite.Close()
@@ -245,7 +245,7 @@ Partial Public Class frmMain
             ElseIf InStr(Line, "fac_deserters ") > 0 Then
                 If panFactionColors.lblCurrentColorDesertersBox.Enabled Then Line = UpdateFields(Line, 5, Format(panFactionColors.ConvertColorToInt(panFactionColors.lblCurrentColorDesertersBox.BackColor), "0"))
             End If
-            stWrite.WriteLine(Line)
+            If Not Line Is Nothing Then stWrite.WriteLine(Line)
         Loop
         stRead.Close()
         stWrite.Close()

@@ -94,7 +94,7 @@ Partial Public Class frmMain
                 ' instead of a fixed number.
                 If panAmmo.numCartridges.Enabled Then s = UpdateFields(s, Tweaks.Ammo.CartridgesField, Format$(panAmmo.numCartridges.Value, "0"))
             End If
-            tempfile.WriteLine(s)
+            If Not s Is Nothing Then tempfile.WriteLine(s)
         End While
 
         ' Both streams are closed only here, after the whole file has been copied.
@@ -151,7 +151,7 @@ Partial Public Class frmMain
                     s = UpdateFields(s, 29, Format$(Format$(panFactionColors.ConvertColorToInt(panFactionColors.lblCurrentColorPlayerSupportersBox.BackColor), "0"), ""))
                 End If
             End If
-            tempfile.WriteLine(s)
+            If Not s Is Nothing Then tempfile.WriteLine(s)
         End While
 
         infile.Close()
@@ -258,7 +258,7 @@ Partial Public Class frmMain
                     s = UpdateFields(s, Tweaks.BattleMapSize.DesertForestField, desertforest)
                 End If
             End If
-            tempfile.WriteLine(s)
+            If Not s Is Nothing Then tempfile.WriteLine(s)
         End While
 
         infile.Close()
@@ -309,7 +309,7 @@ Partial Public Class frmMain
                 If panMerchants.numHorseMax.Enabled Then s = UpdateFields(s, Tweaks.Merchants.HorseMaxField, Format(panMerchants.numHorseMax.Value, "0"))
 
             End If
-            tempfile.WriteLine(s)
+            If Not s Is Nothing Then tempfile.WriteLine(s)
         End While
 
         infile.Close()

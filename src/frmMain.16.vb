@@ -22,7 +22,7 @@ Partial Public Class frmMain
         strFileLine = reader.ReadLine
         writer.WriteLine(strFileLine)
         ' At end of file ReadLine returns Nothing. InStr then finds no match, and the WriteLine
-        ' below still runs once more, so the copy ends with one extra empty line.
+        ' below skips it, so the copy ends where the file did.
         Do Until strFileLine Is Nothing
             strFileLine = reader.ReadLine
 
@@ -160,7 +160,7 @@ Partial Public Class frmMain
 
             End If
             ' Every line is written, whether or not a skill branch edited it.
-            writer.WriteLine(strFileLine)
+            If Not strFileLine Is Nothing Then writer.WriteLine(strFileLine)
         Loop
 
         reader.Close()
@@ -184,8 +184,8 @@ Partial Public Class frmMain
         ' The first line is copied unchanged and is never checked against the template names.
         strFileLine = reader.ReadLine
         writer.WriteLine(strFileLine)
-        ' As in CreateSKILLS, the read that reaches end of file still passes to the final
-        ' WriteLine, which adds one empty line.
+        ' As in CreateSKILLS, the read that reaches end of file passes the final WriteLine
+        ' without adding a line.
         Do Until strFileLine Is Nothing
             strFileLine = reader.ReadLine
 
@@ -276,7 +276,7 @@ Partial Public Class frmMain
             End If
             ' This writes the current line, edited or not. Inside a template block it is the last
             ' line reached, and the loop resumes reading after it.
-            writer.WriteLine(strFileLine)
+            If Not strFileLine Is Nothing Then writer.WriteLine(strFileLine)
         Loop
 
         reader.Close()

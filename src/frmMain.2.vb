@@ -474,7 +474,7 @@ Partial Public Class frmMain
         vOffset = vLenOS - vLen2 + 1
         vCompare = IIf(CaseSensitive = True, vbBinaryCompare, vbTextCompare)
         vChar = 1
-        Do While vChar < vOffset And vCount < findCount
+        Do While vChar <= vOffset And vCount < findCount
             vStr = Mid$(OrigString, vChar, vLen2)
             If StrComp(vStr, Chars, vCompare) = 0 Then
                 vCount = vCount + 1

@@ -26,7 +26,7 @@ Partial Public Class frmMain
                     i = i + 1
                 End While
 
-                While Mid$(myText, i, 1) <> " "
+                While Mid$(myText, i, 1) <> " " And i <= Len(myText)
                     myText = myText.Remove(i - 1, 1)
                 End While
 

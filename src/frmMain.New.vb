@@ -116,7 +116,7 @@ Partial Public Class frmMain
 		sw.WriteLine(strLine)
 		' The first line is written before the loop, and each pass reads one line and then
 		' writes it. At end of file strLine is Nothing: InStr matches none of the keys, and
-		' WriteLine(Nothing) adds an empty last line. An empty file gives a single empty line.
+		' nothing more is written. An empty file gives a single empty line.
 		Do While Not strLine Is Nothing
 			'Move pointer to the next line
 			strLine = sr.ReadLine
@@ -220,6 +220,8 @@ Partial Public Class frmMain
 
 						j = strLine.IndexOf("Door_to_the_village_center. ")
 						i = j + Len("Door_to_the_village_center. ")
+						' Without that option the text goes at the start of the line.
+						If j < 0 Then i = 0
 						strLine = strLine.Insert(i, Tweaks.QuestRepeatTimersVillage.AddMeetToMenuText)
 						Tweaks.QuestRepeatTimersVillage.AddMeetToMenuAdded = True
 					ElseIf Not panQuestsVillage.chkAddMeetToMenu.Checked And Tweaks.QuestRepeatTimersVillage.AddMeetToMenuAdded Then
@@ -252,7 +254,9 @@ Partial Public Class frmMain
 
 						l = strLine.IndexOf("mno_castle_wait")
 						k = l - 1
-						' The text goes in one character ahead of "mno_castle_wait".
+						' The text goes in one character ahead of "mno_castle_wait", or at the
+						' start of the line when that option is missing.
+						If k < 0 Then k = 0
 						strLine = strLine.Insert(k, Tweaks.QuestsMayor.AddMeetToMenuText)
 						Tweaks.QuestsMayor.AddMeetToMenuAdded = True
 					ElseIf Not panQuestsMayor.chkAddMeetToMenu.Checked And Tweaks.QuestsMayor.AddMeetToMenuAdded Then
@@ -355,7 +359,7 @@ Partial Public Class frmMain
 			End If
 
 			'Write line of text to sw (menusTEMP.txt) - always after logic to avoid duplication.
-			sw.WriteLine(strLine)
+			If Not strLine Is Nothing Then sw.WriteLine(strLine)
 		Loop
 		'Close the file writer(menusTEMP.txt)
 		sr.Close()

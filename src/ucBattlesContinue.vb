@@ -34,7 +34,7 @@ Public Class ucBattlesContinue
         If Not Directory.Exists(backupDir) Then
             Directory.CreateDirectory(backupDir)
         End If
-        If File.Exists(frmMain.panSettings.appPath & "\Extra Files\mission_templates.txt") Then
+        If File.Exists(frmMain.modulePath & "\mission_templates.txt") Then
             ' True lets a second backup within the same second overwrite the first.
             File.Copy(frmMain.modulePath & "\mission_templates.txt", backupDir & "\mission_templates.txt", True)
         End If

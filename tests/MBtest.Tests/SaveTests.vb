@@ -57,6 +57,37 @@ Public Class SaveTests
         Assert.Equal(CStr(colors.ConvertColorToInt(colors.lblDefaultColorVaegirsBox.BackColor)), FieldOf(folder, "factions.txt", "fac_kingdom_2 ", 0, 5))
     End Sub
 
+    ''' <summary>
+    ''' The meeting options go into the line after the village and town menus, at the start of
+    ''' the line when the option they follow or precede is not there.
+    ''' </summary>
+    <Fact>
+    Public Sub MeetingOptionsAreAddedWhereTheirNeighbourOptionIsMissing()
+        Dim folder As String = CopyOfModule("Vanilla")
+        File.AppendAllText(Path.Combine(folder, "menus.txt"),
+            "menu_village " & String.Join(" ", Enumerable.Repeat("2", 468)) & " 3 " & vbCrLf & "mno_village_leave 0 Leave. 0 " & vbCrLf &
+            "menu_town " & String.Join(" ", Enumerable.Repeat("2", 444)) & " 4 " & vbCrLf & "mno_town_walk 0 Take_a_walk_around. 0 " & vbCrLf)
+        Dim form As frmMain = LoadedForm(folder, False)
+        form.Panel(Of ucQuestsVillage)().chkAddMeetToMenu.Checked = True
+        form.Panel(Of ucQuestsMayor)().chkAddMeetToMenu.Checked = True
+
+        Dim messages = ClosingMessageBoxes(AddressOf form.SaveAllFiles)
+
+        Assert.Contains(messages, Function(m) m.Contains("Save completed successfully!"))
+        Dim lines As String() = File.ReadAllLines(Path.Combine(folder, "menus.txt"))
+        Dim village As Integer = Array.FindIndex(lines, Function(l) l.StartsWith("menu_village "))
+        Assert.Equal("4", FieldOf(folder, "menus.txt", "menu_village ", 0, 470))
+        Assert.Equal(form.Tweaks.QuestRepeatTimersVillage.AddMeetToMenuText & "mno_village_leave 0 Leave. 0 ", lines(village + 1))
+        Dim town As Integer = Array.FindIndex(lines, Function(l) l.StartsWith("menu_town "))
+        Assert.Equal("5", FieldOf(folder, "menus.txt", "menu_town ", 0, 446))
+        Assert.Equal(form.Tweaks.QuestsMayor.AddMeetToMenuText & "mno_town_walk 0 Take_a_walk_around. 0 ", lines(town + 1))
+    End Sub
+
+    <Fact>
+    Public Sub OldFieldUpdateReplacesTheLastField()
+        Assert.Equal("ab cd X", ShownMainForm().UpdateFieldsOld("ab cd ef", 3, "X"))
+    End Sub
+
     Private Shared Sub RaiseClick(ByVal target As Control)
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {EventArgs.Empty})
     End Sub
@@ -78,5 +109,13 @@ Public Class SaveTests
         Assert.Contains(messages, Function(m) m.Contains("only enabled for Warband"))
         Assert.Equal(oldTemplates, File.ReadAllText(Path.Combine(vanilla, "mission_templates.txt")))
         Assert.False(Directory.Exists(Path.Combine(vanilla, "TweakMB backups")))
+
+        'a Warband module without its own file gets the copy, with nothing to back up
+        warband = CopyOfModule("Warband")
+        form = LoadedForm(warband, True)
+        File.Delete(Path.Combine(warband, "mission_templates.txt"))
+        messages = ClosingMessageBoxes(Sub() form.Panel(Of ucBattlesContinue)().Button1.PerformClick())
+        Assert.Contains(messages, Function(m) m.Contains("Tweak enabled successfully!"))
+        Assert.True(File.Exists(Path.Combine(warband, "mission_templates.txt")))
     End Sub
 End Class
