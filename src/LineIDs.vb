@@ -1,6 +1,3 @@
-Imports System
-Imports System.Resources
-
 Public Class LineIDs
     ''' <summary>
     ''' Each field holds a line ID for one simple trigger tweak. This is a Structure, so assigning

@@ -1,5 +1,3 @@
-Imports System
-
 ''' <summary>
 ''' Holds every value the readers take from the module's files, one structure per group, so
 ''' DisplayInitialValuesTEST can show them and the writers can put them back. Text read with

@@ -1,10 +1,4 @@
 Partial Public Class frmMain
-    Inherits Form
-
-
-#Region "Variables"
-
-#End Region
 
 #Region "Control Enabling/Disabling"
     ''' <summary>

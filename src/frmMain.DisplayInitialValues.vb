@@ -1,9 +1,4 @@
-Imports System
-Imports System.Threading
-Imports Microsoft.Win32
-Imports System.Security.Permissions
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     'read in initial values from mb native
     Sub DisplayInitialValuesTEST()

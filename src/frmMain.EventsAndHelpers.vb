@@ -1,8 +1,6 @@
 Option Strict On
 
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
 
     ''' <summary>
     ''' Every delete sits in one Try, so the first failure (such as a missing file) skips all later

@@ -1,5 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' okToChangePlayerFactionColor is set before the readers run, so each of them sees it as True.

@@ -1,8 +1,6 @@
 Imports System.IO
 
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
 
     ''' <summary>
     ''' Reads ammunition amounts from item_kinds1.txt. For each known item id, the matching control

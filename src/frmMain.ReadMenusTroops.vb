@@ -1,9 +1,6 @@
 Imports System.IO
 
 Partial Public Class frmMain
-   Inherits Form
-#Region "Declarations"
-#End Region
 #Region "Initialize"
    ''' <summary>
    ''' Scans menus.txt under modulePath once, top to bottom. Tweaks and every panel are used without

@@ -1,5 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Scans scripts.txt in modulePath once, top to bottom. For each known script name it takes the

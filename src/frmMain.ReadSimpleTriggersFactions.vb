@@ -1,9 +1,6 @@
 Imports System.IO
-Imports System.Security.Permissions
-Imports System.Xml.Serialization
 
 Partial Public Class frmMain
-    Inherits Form
 
     ''' <summary>
     ''' Scans simple_triggers.txt in the module folder and, for each recognised trigger line, checks

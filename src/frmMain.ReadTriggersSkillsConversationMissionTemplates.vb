@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
 #Region "GetValues"
 

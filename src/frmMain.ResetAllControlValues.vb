@@ -1,9 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
-
-#Region "Variable Declarations"
-
-#End Region
 
 #Region "Resets"
     ''' <summary>

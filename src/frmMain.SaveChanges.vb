@@ -1,6 +1,5 @@
 Imports System.IO 'Input Output for Errors/FileWriting/Reading
 Partial Public Class frmMain
-	Inherits System.Windows.Forms.Form
 
 	Public Sub FindValue(ByVal valueToFind As Integer)
 		Dim ret As Double

@@ -1,5 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     Public Function UpdateFieldsOld(ByVal myText As String, ByVal targetField As Integer, ByVal newValue As String) As String
         Dim currentSection As String

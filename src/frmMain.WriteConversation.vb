@@ -1,5 +1,4 @@
 Partial Public Class frmMain
-    Inherits Form
 
     ''' <summary>
     ''' Rewrites conversation.txt into conversationTEMP.txt in modulePath, one line at a time. A

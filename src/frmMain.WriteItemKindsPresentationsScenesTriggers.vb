@@ -4,7 +4,6 @@ Option Explicit On
 Imports System.IO
 
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Rewrites item_kinds1.txt into item_kinds1TEMP.txt, changing stack sizes only for ammo whose

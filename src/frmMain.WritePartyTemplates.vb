@@ -4,7 +4,6 @@ Option Strict On
 Imports System.IO
 
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Copies party_templates.txt line by line into party_templatesTEMP.txt and changes only the

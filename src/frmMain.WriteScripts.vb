@@ -1,8 +1,6 @@
 Imports System.IO
-Imports System.Text
 
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     Public Sub CreateSCRIPTS()
         Dim strLine As String

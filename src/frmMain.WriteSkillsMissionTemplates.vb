@@ -1,8 +1,6 @@
-Imports System.Math
 Imports System.IO
 
 Partial Public Class frmMain
-    Inherits Form
 
     ''' <summary>
     ''' Copies skills.txt into skillsTEMP.txt, changing the max level and base stat fields of the
