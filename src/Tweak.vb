@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Holds every value the readers take from the module's files, one structure per group, so
-''' DisplayInitialValuesTEST can show them and the writers can put them back. Text read with
+''' DisplayInitialValues can show them and the writers can put them back. Text read with
 ''' DefineFields stays a String; a ...Field member holds the position a writer updates.
 ''' </summary>
 Public Class Tweak

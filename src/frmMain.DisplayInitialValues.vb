@@ -1,7 +1,7 @@
 Partial Public Class frmMain
 
     'read in initial values from mb native
-    Sub DisplayInitialValuesTEST()
+    Sub DisplayInitialValues()
         Try
             ' Each field has its own Try, so one unreadable value disables only that field and
             ' loading carries on with the next. The Catch is reached when CInt cannot convert the
@@ -105,7 +105,7 @@ Partial Public Class frmMain
         End If
 
         ' These bandit party sizes are outside any Try. If CInt cannot convert a value, or the
-        ' result is outside the field's range, the exception leaves DisplayInitialValuesTEST at
+        ' result is outside the field's range, the exception leaves DisplayInitialValues at
         ' once. Every field from here to the end then stays unfilled and is not disabled either,
         ' so nothing placed after this point can rely on having run.
         panPartySizeBandits.numLootersMin.Value = CInt(Tweaks.BanditPartySizes.LootersMin)

@@ -35,7 +35,7 @@ Public Class ucSettings
         frmMain.ResetAllControlValues()
         frmMain.DisableAllControls()
         frmMain.SetInitialValues()
-        frmMain.DisplayInitialValuesTEST()
+        frmMain.DisplayInitialValues()
         Return True
     End Function
 End Class

@@ -5,7 +5,7 @@
 Public Class ucTroopWages
 
     ''' <summary>
-    ''' The base wage is stored as a divider that DisplayInitialValuesTEST shows as
+    ''' The base wage is stored as a divider that DisplayInitialValues shows as
     ''' 25 / divider * 100; this turns the percentage back into that divider.
     ''' </summary>
     Public Function CalcBaseWageModifier() As Decimal

@@ -1,7 +1,7 @@
 Public Class ucVillageImprovements
 
     ''' <summary>
-    ''' DisplayInitialValuesTEST shows the engineering effect as (1 - (number - 10) / divider) * 100,
+    ''' DisplayInitialValues shows the engineering effect as (1 - (number - 10) / divider) * 100,
     ''' with 10 the skill level in numEngiSkillLevel; this turns the percentage back into that number.
     ''' </summary>
     Public Function CalculateNumberToSubtractFrom() As Decimal

@@ -64,7 +64,7 @@ Public Class PanelFormulaTests
         form.Tweaks.TroopWages.BaseWageDivider = "3"
         form.Tweaks.VillageImprovementBuildTimes.EngiNumToSubtractFrom = "30"
         form.Tweaks.VillageImprovementBuildTimes.EngiNumDivider = "30"
-        form.DisplayInitialValuesTEST()
+        form.DisplayInitialValues()
 
         Assert.Equal("3", Format(form.Panel(Of ucTroopWages)().CalcBaseWageModifier(), "0"))
         Assert.Equal("30", Format(form.Panel(Of ucVillageImprovements)().CalculateNumberToSubtractFrom(), "0"))
