@@ -57,11 +57,11 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub btnLoadModule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadModuleVanilla.Click
         warbandModule = False
-        Dim success As Boolean = panSettings.LoadModule()
+        panSettings.LoadModule()
     End Sub
     Private Sub btnLoadModuleWarband_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoadModuleWarband.Click
         warbandModule = True
-        Dim success As Boolean = panSettings.LoadModule()
+        panSettings.LoadModule()
     End Sub
     '------------------------------------------------------------------------------------------------------------------------'
 

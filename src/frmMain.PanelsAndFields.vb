@@ -136,7 +136,6 @@ Partial Public Class frmMain
     ''' panLog are added, but no tree node brings them forward.
     ''' </summary>
     Private Sub AddAllPanels()
-        Dim ucSize As New Size(640, 467)
         panGettingStarted.Location = ucPoint
         Me.Controls.Add(panGettingStarted)
         panCattle.Location = ucPoint
@@ -279,13 +278,10 @@ Partial Public Class frmMain
         Dim fieldCount As Integer
         fieldCount = 0
         Dim i As Integer
-        Dim j As Integer
         i = 1
         Dim thisNum As String
         Do Until fieldCount = targetField Or i > Len(myText)
             thisNum = ""
-            Dim currentField2 As String
-            currentField2 = ""
             fieldCount = fieldCount + 1
 
             ' Mid returns an empty string past the end of the text, so these loops stop there
@@ -294,7 +290,6 @@ Partial Public Class frmMain
                 i = i + 1
             Loop
 
-            j = i
             Do Until Mid(myText, i, 1) = " " Or i > Len(myText)
                 thisNum = thisNum & Mid(myText, i, 1)
                 i = i + 1
@@ -323,13 +318,10 @@ Partial Public Class frmMain
         Dim fieldCount As Integer
         fieldCount = 0
         Dim i As Integer
-        Dim j As Integer
         i = 1
         Dim thisNum As String
         Do Until fieldCount = targetField Or i > Len(myText)
             thisNum = ""
-            Dim currentField2 As String
-            currentField2 = ""
             fieldCount = fieldCount + 1
 
             Do While Mid(myText, i, 1) = " "
@@ -363,7 +355,6 @@ Partial Public Class frmMain
     ''' and the "after" case gives 2.
     ''' </summary>
     Public Function DefineFields3(myText As String, textToFindBefore As String, textToFindAfter As String) As Integer
-        Dim result As Integer
         Dim newStartVal1 As Integer
         Dim newStartVal2 As Integer
         Dim newStartVal As Integer
@@ -372,12 +363,10 @@ Partial Public Class frmMain
             ' The marker's own field count plus one, so the walk stops on the first field past the
             ' marker. " 9 1 3 " has 3 fields, giving 4.
             newStartVal2 = Convert.ToInt32(DefineFields(textToFindBefore, 9999)) + 1
-            result = DefineFields4(myText, newStartVal1, newStartVal2)
-            Return result
+            Return DefineFields4(myText, newStartVal1, newStartVal2)
         ElseIf InStr(myText, textToFindAfter) > 0 Then
             newStartVal = myText.IndexOf(textToFindAfter)
-            result = DefineFields4(myText, newStartVal, 0)
-            Return result
+            Return DefineFields4(myText, newStartVal, 0)
         End If
         Return 0
 
@@ -394,24 +383,17 @@ Partial Public Class frmMain
         Dim fieldCount As Integer
         fieldCount = 0
         Dim i As Integer
-        Dim j As Integer
         Dim currentField As Integer
         i = 1
-        Dim thisNum As String
 
         Do Until i > targetChar
-            thisNum = ""
-            Dim currentField2 As String
-            currentField2 = ""
             fieldCount = fieldCount + 1
 
             Do While Mid(myText, i, 1) = " "
                 i = i + 1
             Loop
 
-            j = i
             Do Until Mid(myText, i, 1) = " " Or i > Len(myText)
-                thisNum = thisNum & Mid(myText, i, 1)
                 i = i + 1
             Loop
 
@@ -424,9 +406,6 @@ Partial Public Class frmMain
         ' This loop always runs targetField times, even after the text has run out, so the result
         ' can exceed the number of fields actually present.
         Do Until currentField = targetField
-            thisNum = ""
-            Dim currentField2 As String
-            currentField2 = ""
             fieldCount = fieldCount + 1
             currentField = currentField + 1
 
@@ -434,9 +413,7 @@ Partial Public Class frmMain
                 i = i + 1
             Loop
 
-            j = i
             Do Until Mid(myText, i, 1) = " " Or i > Len(myText)
-                thisNum = thisNum & Mid(myText, i, 1)
                 i = i + 1
             Loop
 

@@ -9,18 +9,18 @@ Partial Public Class frmMain
     Public Sub GetPARTY_TEMPLATESValues()
         ' modulePath must not end with a separator, since one is added here. A missing file makes
         ' OpenText throw before anything is loaded.
-        Dim X As StreamReader = File.OpenText(modulePath & "\party_templates.txt")
+        Dim reader As StreamReader = File.OpenText(modulePath & "\party_templates.txt")
         Dim InLine As String
         Dim allFields As Integer
         Dim requiredFields As Integer
 
         ' This first line is replaced by the next ReadLine before anything tests it, so the file's
         ' first line is never matched against a party id.
-        InLine = X.ReadLine
+        InLine = reader.ReadLine
         Do While Not InLine Is Nothing
             ' At end of file InLine becomes Nothing, InStr returns 0 for it, no branch matches,
             ' and the loop then exits.
-            InLine = X.ReadLine
+            InLine = reader.ReadLine
             ' The trailing space keeps ids that merely start with this name from matching. Binary
             ' comparison makes the match case-sensitive.
             If InStr(InLine, "pt_looters ", CompareMethod.Binary) > 0 Then
@@ -133,7 +133,7 @@ Partial Public Class frmMain
                 End If
             End If
         Loop
-        X.Close()
+        reader.Close()
     End Sub
 #End Region
 

@@ -1,21 +1,15 @@
 Partial Public Class frmMain
 
     Public Function UpdateFieldsOld(ByVal myText As String, ByVal targetField As Integer, ByVal newValue As String) As String
-        Dim currentSection As String
-        Dim fieldHold As String = ""
         Dim fieldCount As Integer = 0
-        Dim i As Integer = 1, startSpot As Integer
+        Dim i As Integer = 1
 
         While fieldCount <> targetField And i <= Len(myText)
-            currentSection = ""
-            fieldHold = ""
             fieldCount = fieldCount + 1
             While Mid$(myText, i, 1) = " "
                 i = i + 1
             End While
-            startSpot = i
             While Mid$(myText, i, 1) <> " " And i <= Len(myText)
-                currentSection = currentSection + Mid$(myText, i, 1)
                 i = i + 1
             End While
             ' fieldCount is raised before the field is scanned, so this is true once field
@@ -46,14 +40,10 @@ Partial Public Class frmMain
     ''' 3 gives "2", and an empty line or targetField 0 gives "0".
     ''' </summary>
     Public Function UpdateFields(ByVal myText As String, ByVal targetField As Integer, ByVal newValue As String) As String
-        Dim currentSection As String
-        Dim fieldHold As String = ""
         Dim fieldCount As Integer = 0
         Dim i As Integer = 1, startSpot As Integer
 
         While fieldCount <> targetField And i <= Len(myText)
-            currentSection = ""
-            fieldHold = ""
 
             ' Mid$ returns "" past the end of the line, so this skip stops there without a
             ' length check.
@@ -62,7 +52,6 @@ Partial Public Class frmMain
             End While
             startSpot = i
             While Mid$(myText, i, 1) <> " " And i <= Len(myText)
-                currentSection = currentSection + Mid$(myText, i, 1)
                 i = i + 1
             End While
             ' fieldCount counts the fields already passed, so this is true while the current
@@ -104,21 +93,16 @@ Partial Public Class frmMain
     ''' Works like UpdateFields, with underscores as the separator instead of spaces.
     ''' </summary>
     Public Function UpdateFieldsUnderscore(ByVal myText As String, ByVal targetField As Integer, ByVal newValue As String) As String
-        Dim currentSection As String
-        Dim fieldHold As String = ""
         Dim fieldCount As Integer = 0
         Dim i As Integer = 1, startSpot As Integer
 
         While fieldCount <> targetField And i <= Len(myText)
-            currentSection = ""
-            fieldHold = ""
 
             While Mid$(myText, i, 1) = "_"
                 i = i + 1
             End While
             startSpot = i
             While Mid$(myText, i, 1) <> "_" And i <= Len(myText)
-                currentSection = currentSection + Mid$(myText, i, 1)
                 i = i + 1
             End While
             If fieldCount = targetField - 1 Then
