@@ -38,9 +38,9 @@ Partial Public Class frmMain
                 ' Enabled.
                 If panQuestsVillage.chkEldersRepeat.Enabled Then
                     If panQuestsVillage.chkEldersRepeat.Checked Then
-                        line = UpdateFields(line, 9, CStr(2))
+                        line = UpdateFields(line, 9, "2")
                     Else
-                        line = UpdateFields(line, 9, CStr(1))
+                        line = UpdateFields(line, 9, "1")
                     End If
                 End If
 
@@ -151,9 +151,9 @@ Partial Public Class frmMain
                 ' Writes 1 when checked and 0 when not, and only while the box is Enabled.
                 If panPartySize.chkPreventCompanionsLeaving.Enabled Then
                     If panPartySize.chkPreventCompanionsLeaving.Checked Then
-                        line = UpdateFields(line, 8, CStr(1))
+                        line = UpdateFields(line, 8, "1")
                     Else
-                        line = UpdateFields(line, 8, CStr(0))
+                        line = UpdateFields(line, 8, "0")
                     End If
                 End If
 

@@ -11,88 +11,77 @@ Public Class ucFactionColors
     ''' Every current-color handler below follows this same pattern for its own faction.
     ''' </summary>
     Private Sub lblCurrentColorPlayerFactionBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorPlayerFactionBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorPlayerFactionBox.BackColor = FactionColorDialog.Color
             lblCurrentColorPlayerFactionText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorPlayerSupportersBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorPlayerSupportersBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorPlayerSupportersBox.BackColor = FactionColorDialog.Color
             lblCurrentColorPlayerSupportersText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorSwadiaBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorSwadiaBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorSwadiaBox.BackColor = FactionColorDialog.Color
             lblCurrentColorSwadiaText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorVaegirsBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorVaegirsBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorVaegirsBox.BackColor = FactionColorDialog.Color
             lblCurrentColorVaegirsText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorKhergitKhanateBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorKhergitKhanateBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorKhergitKhanateBox.BackColor = FactionColorDialog.Color
             lblCurrentColorKhergitKhanateText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorNordsBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorNordsBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorNordsBox.BackColor = FactionColorDialog.Color
             lblCurrentColorNordsText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorRhodoksBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorRhodoksBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorRhodoksBox.BackColor = FactionColorDialog.Color
             lblCurrentColorRhodoksText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorSarranidSultanateBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorSarranidSultanateBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorSarranidSultanateBox.BackColor = FactionColorDialog.Color
             lblCurrentColorSarranidSultanateText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorOutlawsBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorOutlawsBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorOutlawsBox.BackColor = FactionColorDialog.Color
             lblCurrentColorOutlawsText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorDesertersBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorDesertersBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorDesertersBox.BackColor = FactionColorDialog.Color
             lblCurrentColorDesertersText.ForeColor = FactionColorDialog.Color
         End If
     End Sub
 
     Private Sub lblCurrentColorManhuntersBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblCurrentColorManhuntersBox.Click
-        Dim result As DialogResult = SetCurrentColor()
-        If result = DialogResult.OK Then
+        If SetCurrentColor() = DialogResult.OK Then
             lblCurrentColorManhuntersBox.BackColor = FactionColorDialog.Color
             lblCurrentColorManhuntersText.ForeColor = FactionColorDialog.Color
         End If
@@ -327,8 +316,7 @@ Public Class ucFactionColors
     ''' so it opens on whatever it last held.
     ''' </summary>
     Public Function SetCurrentColor() As System.Windows.Forms.DialogResult
-        Dim result As DialogResult = FactionColorDialog.ShowDialog()
-        Return result
+        Return FactionColorDialog.ShowDialog()
     End Function
 
 #End Region

@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class ucSkills
 
-    Private Sub NumericUpDown2_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numPowerDraw.ValueChanged
+    Private Sub numPowerDraw_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numPowerDraw.ValueChanged
 
     End Sub
 End Class
