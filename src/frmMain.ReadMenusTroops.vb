@@ -24,13 +24,13 @@ Partial Public Class frmMain
             ' For this entry the layout check and all reads use the line SkipLines returns, not
             ' the line holding the entry name.
             newString = SkipLines(mySr, 0)
-            Dim maxToCheck As Integer = 108
+            Dim expectedFieldCount As Integer = 108
             ' The value DefineFields returns for 9999 is compared with a fixed expected number for
             ' each entry. Only an exact match enables the controls and reads values, since the
             ' field positions used below hold only for that layout. A non-numeric result makes
             ' Convert.ToInt32 throw FormatException.
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panArena.numBet1.Enabled = True
                panArena.numBet2.Enabled = True
                panArena.numBet3.Enabled = True
@@ -66,31 +66,31 @@ Partial Public Class frmMain
                panArena.numBet5.Enabled = False
             End If
          ElseIf InStr(newString, "mno_cattle_drive_away ") > 0 Then
-            Dim maxToCheck As Integer = 75
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim expectedFieldCount As Integer = 75
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panCattle.chkCattleMoveType.Enabled = True
                Tweaks.CattleMoveType.MoveType = DefineFields(newString, 13)
             Else
                panCattle.chkCattleMoveType.Enabled = False
             End If
          ElseIf InStr(newString, "menu_town_tournament_won ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
-               maxToCheck = 90
+               expectedFieldCount = 90
                ' The positions are the same for both module types. Only the expected value
                ' differs: 90 here, 125 for Warband.
                Tweaks.TournamentRenown.RenownForWinField = 14
                Tweaks.TournamentRenown.RelationGainedWithTownField = 19
                Tweaks.TournamentRenown.XPGainedField = 26
             Else
-               maxToCheck = 125
+               expectedFieldCount = 125
                Tweaks.TournamentRenown.RenownForWinField = 14
                Tweaks.TournamentRenown.RelationGainedWithTownField = 19
                Tweaks.TournamentRenown.XPGainedField = 26
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panArena.numRenown.Enabled = True
                panArena.numRelationGainedWithTown.Enabled = True
                panArena.numXPGained.Enabled = True
@@ -103,9 +103,9 @@ Partial Public Class frmMain
                panArena.numXPGained.Enabled = False
             End If
          ElseIf InStr(newString, "menu_center_improve ") > 0 Then
-            Dim maxToCheck As Integer = 90
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim expectedFieldCount As Integer = 90
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panVillageImprovements.numBuildSpeed.Enabled = True
                panVillageImprovements.numDaysAdded.Enabled = True
                panVillageImprovements.numEngiEffect.Enabled = True
@@ -121,9 +121,9 @@ Partial Public Class frmMain
                panVillageImprovements.numEngiSkillLevel.Enabled = False
             End If
          ElseIf InStr(newString, "menu_village ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
-               maxToCheck = 470
+               expectedFieldCount = 470
                ' The Warband layout moves each of these four positions by 49 (240 → 289, 249 →
                ' 298) and the expected value by 53 (470 → 523).
                Tweaks.BanditInfestations.BanditsMultiplierField = 240
@@ -131,14 +131,14 @@ Partial Public Class frmMain
                Tweaks.BanditInfestations.FarmersMinField = 248
                Tweaks.BanditInfestations.FarmersMaxField = 249
             Else
-               maxToCheck = 523
+               expectedFieldCount = 523
                Tweaks.BanditInfestations.BanditsMultiplierField = 289
                Tweaks.BanditInfestations.BanditsDividerField = 293
                Tweaks.BanditInfestations.FarmersMinField = 297
                Tweaks.BanditInfestations.FarmersMaxField = 298
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panQuestsVillage.chkAddMeetToMenu.Enabled = True
                panBanditInfestations.numBanditsMultiplier.Enabled = True
                panBanditInfestations.numFarmersMax.Enabled = True
@@ -165,14 +165,14 @@ Partial Public Class frmMain
                If InStr(newString, Tweaks.QuestRepeatTimersVillage.AddMeetToMenuText) > 0 Then Tweaks.QuestRepeatTimersVillage.AddMeetToMenuAdded = True
             End If
          ElseIf InStr(newString, "menu_town ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
-               maxToCheck = 446
+               expectedFieldCount = 446
             Else
-               maxToCheck = 567
+               expectedFieldCount = 567
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panQuestsMayor.chkAddMeetToMenu.Enabled = True
                If Not warbandModule Then
                   ' As with the village entry, the position read equals the expected value: 446
@@ -189,34 +189,34 @@ Partial Public Class frmMain
                If InStr(newString, Tweaks.QuestsMayor.AddMeetToMenuText) > 0 Then Tweaks.QuestsMayor.AddMeetToMenuAdded = True
             End If
          ElseIf InStr(newString, "menu_permanent_damage ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
-               maxToCheck = 109
+               expectedFieldCount = 109
                Tweaks.Misc.DisableStatLossFlagField = 106
             Else
-               maxToCheck = 109
+               expectedFieldCount = 109
                Tweaks.Misc.DisableStatLossFlagField = 106
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panMisc.chkDisableStatLoss.Enabled = True
                Tweaks.Misc.DisableStatLossFlag = DefineFields(newString, Tweaks.Misc.DisableStatLossFlagField)
             Else
                panMisc.chkDisableStatLoss.Enabled = False
             End If
          ElseIf InStr(newString, "menu_construct_ladders ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
-               maxToCheck = 57
+               expectedFieldCount = 57
                Tweaks.Sieges.LadderDividerField = 28
                Tweaks.Sieges.LadderDividerTextField = 34
             Else
-               maxToCheck = 57
+               expectedFieldCount = 57
                Tweaks.Sieges.LadderDividerField = 28
                Tweaks.Sieges.LadderDividerTextField = 34
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panSieges.numEngiSkill.Enabled = True
                panSieges.numLadderDivider.Enabled = True
                ' The text value comes from the entry line and must be read before SkipLines
@@ -229,18 +229,18 @@ Partial Public Class frmMain
                panSieges.numLadderDivider.Enabled = False
             End If
          ElseIf InStr(newString, "menu_construct_siege_tower ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
-               maxToCheck = 53
+               expectedFieldCount = 53
                Tweaks.Sieges.SiegeTowerMultiplierField = 24
                Tweaks.Sieges.SiegeTowerMultiplierTextField = 30
             Else
-               maxToCheck = 53
+               expectedFieldCount = 53
                Tweaks.Sieges.SiegeTowerMultiplierField = 24
                Tweaks.Sieges.SiegeTowerMultiplierTextField = 30
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panSieges.numSiegeTowerMultiplier.Enabled = True
                ' Same order as the ladders entry: read the text from the entry line first, then
                ' the multiplier from the next line.
@@ -251,16 +251,16 @@ Partial Public Class frmMain
                panSieges.numSiegeTowerMultiplier.Enabled = False
             End If
          ElseIf InStr(newString, "mno_begin_adventuring ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.HonorOther.SelectNobleBackgroundField = 136
-               maxToCheck = 1525
+               expectedFieldCount = 1525
             Else
                Tweaks.HonorOther.SelectNobleBackgroundField = 136
-               maxToCheck = 1525
+               expectedFieldCount = 1525
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panHonorOther.numSelectNobleBackground.Enabled = True
                Tweaks.HonorOther.SelectNobleBackground = DefineFields(newString, Tweaks.HonorOther.SelectNobleBackgroundField)
             Else
@@ -270,16 +270,16 @@ Partial Public Class frmMain
             ' For this entry and the three after it, the check and the read apply to the line
             ' after the entry name.
             newString = SkipLines(mySr, 0)
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.HonorQuests.DefeatBandits1Field = 0
-               maxToCheck = 0
+               expectedFieldCount = 0
             Else
                Tweaks.HonorQuests.DefeatBandits1Field = 32
-               maxToCheck = 36
+               expectedFieldCount = 36
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panHonorQuests.numDefeatBandits1.Enabled = True
                Tweaks.HonorQuests.DefeatBandits1 = DefineFields(newString, Tweaks.HonorQuests.DefeatBandits1Field)
             Else
@@ -287,16 +287,16 @@ Partial Public Class frmMain
             End If
          ElseIf InStr(newString, "menu_train_peasants_against_bandits_success ") > 0 Then
             newString = SkipLines(mySr, 0)
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.HonorQuests.DefeatBandits2Field = 32
-               maxToCheck = 35
+               expectedFieldCount = 35
             Else
                Tweaks.HonorQuests.DefeatBandits2Field = 32
-               maxToCheck = 35
+               expectedFieldCount = 35
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panHonorQuests.numDefeatBandits2.Enabled = True
                Tweaks.HonorQuests.DefeatBandits2 = DefineFields(newString, Tweaks.HonorQuests.DefeatBandits2Field)
             Else
@@ -304,16 +304,16 @@ Partial Public Class frmMain
             End If
          ElseIf InStr(newString, "menu_enemy_offer_ransom_for_prisoner ") > 0 Then
             newString = SkipLines(mySr, 0)
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.HonorOther.RejectRansomField = 33
-               maxToCheck = 40
+               expectedFieldCount = 40
             Else
                Tweaks.HonorOther.RejectRansomField = 33
-               maxToCheck = 40
+               expectedFieldCount = 40
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panHonorOther.numRejectRansom.Enabled = True
                Tweaks.HonorOther.RejectRansom = DefineFields(newString, Tweaks.HonorOther.RejectRansomField)
             Else
@@ -321,92 +321,92 @@ Partial Public Class frmMain
             End If
          ElseIf InStr(newString, "menu_oath_fulfilled ") > 0 Then
             newString = SkipLines(mySr, 0)
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.Misc.MercenaryContractLengthRenewField = 21
-               maxToCheck = 35
+               expectedFieldCount = 35
             Else
                Tweaks.Misc.MercenaryContractLengthRenewField = 21
-               maxToCheck = 35
+               expectedFieldCount = 35
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panMisc.numMercenaryContractLengthRenew.Enabled = True
                Tweaks.Misc.MercenaryContractLengthRenew = DefineFields(newString, Tweaks.Misc.MercenaryContractLengthRenewField)
             Else
                panMisc.numMercenaryContractLengthRenew.Enabled = False
             End If
          ElseIf InStr(newString, "menu_camp_recruit_prisoners ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.RecruitPrisoners.ModifierField = 54
-               maxToCheck = 211
+               expectedFieldCount = 211
             Else
                Tweaks.RecruitPrisoners.ModifierField = 54
-               maxToCheck = 211
+               expectedFieldCount = 211
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
             ' This entry and the four after it have no Else branch, so a mismatch leaves the
             ' control's Enabled state as it was.
-            If direction = maxToCheck Then
+            If fieldCount = expectedFieldCount Then
                panRecruitPrisoners.numModifier.Enabled = True
                Tweaks.RecruitPrisoners.Modifier = DefineFields(newString, Tweaks.RecruitPrisoners.ModifierField)
             End If
          ElseIf InStr(newString, "mno_camp_recruit_prisoners ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.RecruitPrisoners.RecruitIntervalField = 12
-               maxToCheck = 78
+               expectedFieldCount = 78
             Else
                Tweaks.RecruitPrisoners.RecruitIntervalField = 12
-               maxToCheck = 100
+               expectedFieldCount = 100
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panRecruitPrisoners.numRecruitInterval.Enabled = True
                Tweaks.RecruitPrisoners.RecruitInterval = DefineFields(newString, Tweaks.RecruitPrisoners.RecruitIntervalField)
             End If
          ElseIf InStr(newString, "mno_camp_recruit_prisoners_accept ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.RecruitPrisoners.MoraleLostField = 21
-               maxToCheck = 62
+               expectedFieldCount = 62
             Else
                Tweaks.RecruitPrisoners.MoraleLostField = 21
-               maxToCheck = 62
+               expectedFieldCount = 62
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panRecruitPrisoners.numMoraleLost.Enabled = True
                Tweaks.RecruitPrisoners.MoraleLost = DefineFields(newString, Tweaks.RecruitPrisoners.MoraleLostField)
             End If
          ElseIf InStr(newString, "menu_castle_taken ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.ProsperityGeneral.ConqueredPlayerInvolvedField = 35
-               maxToCheck = 125
+               expectedFieldCount = 125
             Else
                Tweaks.ProsperityGeneral.ConqueredPlayerInvolvedField = 55
-               maxToCheck = 160
+               expectedFieldCount = 160
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panProsperityGeneral.numConqueredPlayerInvolved.Enabled = True
                Tweaks.ProsperityGeneral.ConqueredPlayerInvolved = DefineFields(newString, Tweaks.ProsperityGeneral.ConqueredPlayerInvolvedField)
             End If
          ElseIf InStr(newString, "menu_requested_castle_granted_to_another ") > 0 Then
-            Dim maxToCheck As Integer
+            Dim expectedFieldCount As Integer
             If Not warbandModule Then
                Tweaks.HowFiefsAreAwarded.NotAwardedCompensationField = 34
                Tweaks.HowFiefsAreAwarded.NotAwardedCompensationField2 = 34
-               maxToCheck = 35
+               expectedFieldCount = 35
             Else
                Tweaks.HowFiefsAreAwarded.NotAwardedCompensationField = 34
                Tweaks.HowFiefsAreAwarded.NotAwardedCompensationField2 = 34
-               maxToCheck = 43
+               expectedFieldCount = 43
             End If
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                panHowFiefsAreAwarded.numNotAwardedCompensation.Enabled = True
                Tweaks.HowFiefsAreAwarded.NotAwardedCompensation = DefineFields(newString, Tweaks.HowFiefsAreAwarded.NotAwardedCompensationField)
             End If
@@ -430,9 +430,9 @@ Partial Public Class frmMain
             ' The check and the skill reads use the line SkipLines returns for 3, not the
             ' trp_cattle line.
             newString = SkipLines(mySr, 3)
-            Dim maxToCheck As Integer = 6
-            Dim direction As Integer = Convert.ToInt32(DefineFields(newString, 9999))
-            If direction = maxToCheck Then
+            Dim expectedFieldCount As Integer = 6
+            Dim fieldCount As Integer = Convert.ToInt32(DefineFields(newString, 9999))
+            If fieldCount = expectedFieldCount Then
                ' For a Warband module a match neither enables chkCattleMoveSpeed nor reads the
                ' skills. Only the mismatch path changes the control.
                If Not warbandModule Then

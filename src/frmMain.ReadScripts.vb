@@ -9,9 +9,9 @@ Partial Public Class frmMain
     ''' </summary>
     Public Sub GetSCRIPTSValues()
 
-        ' scriptVersion holds the number DefineFields gives for index 9999, whatever the name
-        ' suggests. checkScriptLine holds the value it must equal.
-        Dim scriptVersion As Integer
+        ' scriptFieldCount holds the number DefineFields gives for index 9999. checkScriptLine
+        ' holds the value it must equal.
+        Dim scriptFieldCount As Integer
         Dim checkScriptLine As Integer
 
         Dim fileReader As System.IO.StreamReader
@@ -47,8 +47,8 @@ Partial Public Class frmMain
                 ' the count differs needs both the count and the indices updated together, or the
                 ' wrong fields would be read. If Convert.ToInt32 cannot convert the result, it
                 ' throws and the scan stops.
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panPartySize.numBasePartySize.Enabled = True
                     panPartySize.numSizePerLeadership.Enabled = True
                     panPartySize.numRenownPerTroop.Enabled = True
@@ -78,10 +78,10 @@ Partial Public Class frmMain
                     Tweaks.PartyMorale.MoraleFromLeadershipKingField = 72
                     Tweaks.PartyMorale.MoraleNegatedByHeroesField = 28
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here. On a mismatch, the morale controls keep whatever Enabled
                 ' state they already had.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panPartySize.numMoralePerLeadershipNotKing.Enabled = True
                     panPartySize.numMoraleLostPerHero.Enabled = True
                     Tweaks.PartyMorale.MoraleNegatedByHeroes = DefineFields(scriptLine, Tweaks.PartyMorale.MoraleNegatedByHeroesField)
@@ -173,8 +173,8 @@ Partial Public Class frmMain
                     Tweaks.QuestsLord.TrainTroopsField = 2244
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panQuestsVillage.numIntervalDeliverCattle.Enabled = True
                     panQuestsVillage.numIntervalDeliverGrain.Enabled = True
                     panQuestsVillage.numIntervalTrainVillagers.Enabled = True
@@ -300,8 +300,8 @@ Partial Public Class frmMain
                     checkScriptLine = 95 'counts ends of lines
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panEnemyLordEscapeCaptureRates.numLordEscapeRateAfterBattle.Enabled = True
                     If warbandModule = False Then
                         Tweaks.EnemyLordEscapeCaptureRates.EscapeChanceAfterBattle = DefineFields(scriptLine, 42)
@@ -332,10 +332,10 @@ Partial Public Class frmMain
                     Tweaks.TroopRecruitment.ChanceOfGettingHigherTierField = 43
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here. On a mismatch, the recruitment controls keep their
                 ' previous Enabled state.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panTroopRecruitment.numLargeRecruitmentAdd.Enabled = True
                     panTroopRecruitment.numLargeRecruitmentDivider.Enabled = True
                     panTroopRecruitment.numMaxTroopsSmallRecruitment.Enabled = True
@@ -363,8 +363,8 @@ Partial Public Class frmMain
                 scriptLine = SkipLines(fileReader, 0)
                 ' Both module types must give 26, with the leadership value at field 19.
                 checkScriptLine = 26 'number of + statements
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panPrisoners.numPrisonersPerLeadership.Enabled = True
                     Tweaks.Prisoners.PrisonersPerLeadership = DefineFields(scriptLine, 19)
                 Else
@@ -375,8 +375,8 @@ Partial Public Class frmMain
                 scriptLine = SkipLines(fileReader, 0)
                 ' Both module types must give 40, with the sell value at field 8.
                 checkScriptLine = 40 'number of  statements
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panPrisoners.numPrisonerSellValue.Enabled = True
                     Tweaks.Prisoners.PrisonerSellValue = DefineFields(scriptLine, 8)
                 Else
@@ -394,8 +394,8 @@ Partial Public Class frmMain
                     checkScriptLine = 2940 'number of  statements
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panPartySize.chkDisableCompanionInteraction.Enabled = True
                     If warbandModule = False Then
                         Tweaks.PartyMorale.DisableCompanionInteraction = DefineFields(scriptLine, 847)
@@ -414,8 +414,8 @@ Partial Public Class frmMain
                     checkScriptLine = 674 'number of  statements
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panPartySizeBandits.numForestBanditsParties.Enabled = True
                     panPartySizeBandits.numLootersParties.Enabled = True
                     panPartySizeBandits.numMountainBanditsParties.Enabled = True
@@ -459,8 +459,8 @@ Partial Public Class frmMain
                 Else
                     checkScriptLine = 91 'number of  statements
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panPrisoners.numPrisonerLordRansomChance.Enabled = True
                     If warbandModule = False Then
                         Tweaks.Prisoners.PrisonerLordRansomChance = DefineFields(scriptLine, 55)
@@ -482,8 +482,8 @@ Partial Public Class frmMain
                 Else
                     checkScriptLine = 148 'counts ends of lines
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
 
                     panTroopWages.numBaseWageModifier.Enabled = True
                     panTroopWages.numCompanionMultiplier.Enabled = True
@@ -516,8 +516,8 @@ Partial Public Class frmMain
                 Else
                     checkScriptLine = 123 'counts ends of lines
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     ' game_get_troop_wage also enables numGarrisonDivider, and its Else does not
                     ' disable it. Whichever of the two wage scripts comes later in the file sets
                     ' this control's final state.
@@ -542,8 +542,8 @@ Partial Public Class frmMain
 
                     ' There is no Else here. On a mismatch, the fief multiplier controls keep
                     ' their previous Enabled state.
-                    scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                    If scriptVersion = checkScriptLine Then
+                    scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                    If scriptFieldCount = checkScriptLine Then
                         panAssigningFiefs.numRelationGained.Enabled = True
                         panAssigningFiefs.numMultiplier1_3.Enabled = True
                         panAssigningFiefs.numMultiplier16_31.Enabled = True
@@ -571,8 +571,8 @@ Partial Public Class frmMain
 
                 checkScriptLine = 28 'counts script lines
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
 
                     panMisc.numMercenariesAvailableMin.Enabled = True
                     panMisc.numMercenariesAvailableMax.Enabled = True
@@ -591,8 +591,8 @@ Partial Public Class frmMain
 
                 checkScriptLine = 172 'counts script lines
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panRightToRule.numMakePeace.Enabled = True
                     Tweaks.RightToRule.MakePeace = DefineFields(scriptLine, Tweaks.RightToRule.MakePeaceField)
                 Else
@@ -613,8 +613,8 @@ Partial Public Class frmMain
                     checkScriptLine = 889 'counts script lines
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panRightToRule.numResolveDisputeAborted.Enabled = True
                     panHonorQuests.numJoinFaction.Enabled = True
 
@@ -641,9 +641,9 @@ Partial Public Class frmMain
                     Tweaks.Sieges.SiegeTowerSpeedMultiplierField = 237
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
 
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panSieges.numSiegeTowerSpeedMultiplier.Enabled = True
                     Tweaks.Sieges.SiegeTowerSpeedMultiplier = DefineFields(scriptLine, Tweaks.Sieges.SiegeTowerSpeedMultiplierField)
                 Else
@@ -653,11 +653,11 @@ Partial Public Class frmMain
             ElseIf InStr(scriptLine, "activate_player_faction ") > 0 And InStr(scriptLine, "deactivate_player_faction ") <= 0 Then
                 scriptLine = SkipLines(fileReader, 0)
                 checkScriptLine = 198
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' This branch can only clear okToChangePlayerFactionColor and never sets it True.
                 ' For a matching script to leave the flag on, it has to be True before this method
                 ' runs.
-                If scriptVersion <> checkScriptLine Then
+                If scriptFieldCount <> checkScriptLine Then
                     okToChangePlayerFactionColor = False
 
                 End If
@@ -675,8 +675,8 @@ Partial Public Class frmMain
 
                 checkScriptLine = 235 'counts script lines
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panHonorOther.numAttackNoProvocation.Enabled = True
                     panHonorOther.numIgnoreProvocation.Enabled = True
                     panHonorOther.numDeclareWar.Enabled = True
@@ -709,10 +709,10 @@ Partial Public Class frmMain
                     Tweaks.BanditInfestations.ChanceForInfestationField = 110
                     Tweaks.ProsperityVillage.InfestedWithBanditsField = 153
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here. On a mismatch, both controls keep their previous Enabled
                 ' state.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panBanditInfestations.numChanceForInfestation.Enabled = True
                     panProsperityVillage.numInfestedWithBandits.Enabled = True
 
@@ -736,9 +736,9 @@ Partial Public Class frmMain
                     checkScriptLine = 48 'script lines
                     Tweaks.ImprovementEffects.MillPermanentProsperityIncreaseField = 42
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here, so a mismatch leaves the mill control as it was.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panImprovementEffects.numMillPermanentProsperityIncrease.Enabled = True
                     Tweaks.ImprovementEffects.MillPermanentProsperityIncrease = DefineFields(scriptLine, Tweaks.ImprovementEffects.MillPermanentProsperityIncreaseField)
                 End If
@@ -755,10 +755,10 @@ Partial Public Class frmMain
                     checkScriptLine = 572 'script lines
                     Tweaks.ImprovementEffects.WatchTowerSpottingDistanceField = 62
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here, so a mismatch leaves the spotting distance control as it
                 ' was.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panImprovementEffects.numWatchTowerSpottingDistance.Enabled = True
                     Tweaks.ImprovementEffects.WatchTowerSpottingDistance = DefineFields(scriptLine, Tweaks.ImprovementEffects.WatchTowerSpottingDistanceField)
                 End If
@@ -777,9 +777,9 @@ Partial Public Class frmMain
                     Tweaks.ImprovementEffects.WatchTowerAdditionalLootingTimeDividerField = 174
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here. The one control enabled below covers both values read.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panImprovementEffects.numWatchTowerAdditionalLootingTime.Enabled = True
                     Tweaks.ImprovementEffects.WatchTowerAdditionalLootingTime = DefineFields(scriptLine, Tweaks.ImprovementEffects.WatchTowerAdditionalLootingTimeField)
                     Tweaks.ImprovementEffects.WatchTowerAdditionalLootingTimeDivider = DefineFields(scriptLine, Tweaks.ImprovementEffects.WatchTowerAdditionalLootingTimeDividerField)
@@ -798,8 +798,8 @@ Partial Public Class frmMain
                     checkScriptLine = 180 'script lines
                     Tweaks.Misc.RunAwayTimerField = 73
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panMisc.numRunAwayTime.Enabled = True
                     Tweaks.Misc.RunAwayTimer = DefineFields(scriptLine, Tweaks.Misc.RunAwayTimerField)
                 End If
@@ -830,9 +830,9 @@ Partial Public Class frmMain
                     Tweaks.AILords.RenownPerTroopField = 60
                     Tweaks.AILords.SizePerLeadershipField = 42
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here, so a mismatch leaves every AI lord control as it was.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panAILords.numBasePartySize.Enabled = True
                     panAILords.numBonusSizeForLeader.Enabled = True
 
@@ -872,8 +872,8 @@ Partial Public Class frmMain
                     Tweaks.ProsperityVillage.LootedField = 52
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panProsperityVillage.numLooted.Enabled = True
                     Tweaks.ProsperityVillage.Looted = DefineFields(scriptLine, Tweaks.ProsperityVillage.LootedField)
                 End If
@@ -895,10 +895,10 @@ Partial Public Class frmMain
                     Tweaks.ProsperityVillage.GoldPerIncreaseRemovedField = 147
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' The removed-gold index set above is not read here, and no control is enabled for
                 ' it. There is no Else, so a mismatch leaves both controls as they were.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
                     panProsperityVillage.numMinimumGold.Enabled = True
                     panProsperityVillage.numGoldPerIncrease.Enabled = True
 
@@ -919,8 +919,8 @@ Partial Public Class frmMain
                     Tweaks.ProsperityGeneral.LossUnderSiegeChanceField = 55
                     Tweaks.ProsperityGeneral.LossUnderSiegeField = 64
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panProsperityGeneral.numLossUnderSiegeChance.Enabled = True
                     panProsperityGeneral.numLossUnderSiege.Enabled = True
 
@@ -938,8 +938,8 @@ Partial Public Class frmMain
                     checkScriptLine = 1463 'script lines
                     Tweaks.ProsperityGeneral.ConqueredPlayerNotInvolvedField = 1115
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panProsperityGeneral.numConqueredPlayerNotInvolved.Enabled = True
                     Tweaks.ProsperityGeneral.ConqueredPlayerNotInvolved = DefineFields(scriptLine, Tweaks.ProsperityGeneral.ConqueredPlayerNotInvolvedField)
                 End If
@@ -957,8 +957,8 @@ Partial Public Class frmMain
                     Tweaks.ProsperityGeneral.CaravanCheck1Field = 147
                     Tweaks.ProsperityGeneral.CaravanCheck2Field = 177
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panProsperityGeneral.numCaravanCheck1.Enabled = True
                     panProsperityGeneral.numCaravanCheck2.Enabled = True
                     Tweaks.ProsperityGeneral.CaravanCheck1 = DefineFields(scriptLine, Tweaks.ProsperityGeneral.CaravanCheck1Field)
@@ -995,10 +995,10 @@ Partial Public Class frmMain
                     Tweaks.HowFiefsAreAwarded.ScoreTownField = 141
                     Tweaks.HowFiefsAreAwarded.ScoreVillageCastleField = 130
                 End If
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
                 ' There is no Else here, so a mismatch leaves the fief award controls as they
                 ' were.
-                If scriptVersion = checkScriptLine Then
+                If scriptFieldCount = checkScriptLine Then
 
                     panHowFiefsAreAwarded.num1Controversy.Enabled = True
                     panHowFiefsAreAwarded.num1RelationAssignedToSelf.Enabled = True
@@ -1042,8 +1042,8 @@ Partial Public Class frmMain
                     Tweaks.RightToRule.GetMarriedField = 199
                 End If
 
-                scriptVersion = Convert.ToInt32(DefineFields(scriptLine, 9999))
-                If scriptVersion = checkScriptLine Then
+                scriptFieldCount = Convert.ToInt32(DefineFields(scriptLine, 9999))
+                If scriptFieldCount = checkScriptLine Then
                     panRightToRule.numGetMarried.Enabled = True
                     Tweaks.RightToRule.GetMarried = DefineFields(scriptLine, Tweaks.RightToRule.GetMarriedField)
                 End If
