@@ -24,7 +24,7 @@ Partial Public Class frmMain
     ''' Picks the panel by the node's display text. Renaming a tree node therefore needs the
     ''' matching string changed here. Text with no match leaves the current panel in front.
     ''' </summary>
-    Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treeMenu.AfterSelect
+    Private Sub treeMenu_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treeMenu.AfterSelect
         If moduleLoaded = True Then
             If treeMenu.SelectedNode.Text = "Getting Started" Then
                 panGettingStarted.BringToFront()
